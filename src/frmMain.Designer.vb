@@ -1,0 +1,53 @@
+Partial Class frmMain
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents rbMain As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents dlfSkin As DevExpress.LookAndFeel.DefaultLookAndFeel
+    Friend WithEvents bbiNewProject As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiOpen As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiSaveProject As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pupSave As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents bbiSavePup As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiSaveAsPup As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiInfo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiNewTable As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pupNewTable As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents rpgDetails As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rpgTables As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents bbiEditTable As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiImport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiDeleteTable As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiAddColumn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pupNewColumn As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents bbiEditColumn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rpgColumns As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents bbiDeleteColumn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiSortTable As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage4 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents bbiReportAll As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiReportSelected As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rpgReport As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup6 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPage5 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents BarButtonItem13 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem14 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem15 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rpgVBNet As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rpgSQL As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents bbiCodesVB As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiHelpModule As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pupSQL As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents BarButtonItem20 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiDrop As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiDropAndCreate As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiNewTablePup As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiInsertTable As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiNewColumnPup As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiInsertColumnPup As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem31 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem32 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnMoveUp As DevExpress.XtraEditors.SimpleButton
+End Class
