@@ -51,7 +51,7 @@ Public Class _Table
         m_Columns.Add(objColumn)
     End Sub
     Public Function ToString()
-        Return String.Format("<table>|{0}|{1}|{2}|{3}|{4}", Name, Description, IdentityColumn, vbCrLf, Columns_ToString())
+        Return String.Format("<table>|{0}|{1}|{2}|{3}{4}", Name, Description, IdentityColumn, vbCrLf, Columns_ToString())
     End Function
     Public Function Columns_ToString() As String
         Dim arr As New ArrayList

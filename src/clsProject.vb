@@ -27,6 +27,26 @@ Public Class clsProject
         m_DataBaseName = String.Empty
         m_strSlnPath = String.Empty
     End Sub
+    ''' <summary>Opens the project file at this path.</summary>
+    Public Sub New(ByVal fileName As String)
+        Me.New()
+        m_strSaveTo = fileName
+        OpenProject()
+    End Sub
+    ''' <summary>
+    ''' Makes a new project: the folder, and in it the project file named after the title.
+    ''' </summary>
+    Public Sub New(ByVal folder As String, ByVal title As String, ByVal database As String, ByVal desc As String, ByVal slnPath As String)
+        Me.New()
+        Dim projectFolder As String = IO.Path.GetFullPath(folder.Replace("\"c, IO.Path.DirectorySeparatorChar))
+        CreateDirectory(projectFolder)
+        m_ProjectTitle = title
+        m_DataBaseName = database
+        m_tDesc = desc
+        m_strSlnPath = slnPath
+        m_strSaveTo = IO.Path.Combine(projectFolder, title & ".mzdb")
+        SaveProject()
+    End Sub
 
     'Methods:
     Public Sub OpenProject()

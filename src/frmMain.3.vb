@@ -14,7 +14,7 @@ Partial Public Class frmMain
         frm.ShowDialog()
     End Sub
 
-    Private Sub bbiOpen_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiOpen.ItemClick
+    Private Sub OpenProjectClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiOpen.ItemClick
         Dim Re As New OpenFileDialog
         ' Defaults to No so that when CheckProjectState returns True, no prompt is shown and the
         ' file dialog opens without saving first.

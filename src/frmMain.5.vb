@@ -10,7 +10,7 @@ Imports Project
 Partial Public Class frmMain
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    Private Sub InitApplication(e As Object, n As EventArgs)
+    Private Sub InitApplication(e As Object, n As EventArgs) Handles MyBase.Load
         'Get Skin Stored in Start Up'
         Dim StoredSkin As String = FileIO.FileSystem.ReadAllText(Application.StartupPath + gConstants.SkinFilePath).Trim
         ' The stored text "Default" maps to the configured default skin; any other text is used as

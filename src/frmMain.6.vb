@@ -31,7 +31,6 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub ExitApplication(sender As Object, e As DevExpress.XtraBars.Ribbon.BackstageViewItemEventArgs) Handles btnExit.ItemClick
-        If Global.Resources.StringTable.GetFlag(100) Then Exit Sub
         Dim mvrResult As DialogResult
 
         If XtraMessageBox.Show(" Are you sure you want to exit the application ? ", "Jordan Reyes - Easy DataBase Scheme", MessageBoxButtons.YesNo, MessageBoxIcon.Question) _
@@ -65,7 +64,6 @@ Partial Public Class frmMain
 #Region "Buttons & others"
 
     Private Sub CreateNewProject(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiClose.ItemClick
-        If Global.Resources.StringTable.GetFlag(84) Then Exit Sub
         Dim mvrResult As DialogResult
 
         If XtraMessageBox.Show(" Are you sure you want to exit the application ? ", "Jordan Reyes - Easy DataBase Scheme", MessageBoxButtons.YesNo, MessageBoxIcon.Question) _
@@ -110,7 +108,6 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub MoveNodeUp(sender As Object, e As EventArgs) Handles btnMoveUp.Click
-        If Global.Resources.StringTable.GetFlag(88) Then Exit Sub
         Try
             Dim n As Integer = Me.tlScheme.GetNodeIndex(Me.tlScheme.FocusedNode)
             ' The first node stays where it is.
@@ -130,7 +127,6 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub MoveNodeDown(sender As Object, e As EventArgs) Handles btnMoveDown.Click
-        If Global.Resources.StringTable.GetFlag(92) Then Exit Sub
         Try
             Dim n As Integer = tlScheme.GetNodeIndex(Me.tlScheme.FocusedNode)
             If n >= 0 Then
@@ -145,8 +141,6 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub SaveSchema(sender As Object, e As EventArgs) Handles btnPaste.Click
-        ' Unlike the other handlers, this one proceeds only when the flag is True.
-        If Global.Resources.StringTable.GetFlag(96) = False Then Exit Sub
 
 
         Try
@@ -185,7 +179,6 @@ Partial Public Class frmMain
 #Region "Old Code"
 
     Private Sub ExportReport(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem3.ItemClick
-        If Global.Resources.StringTable.GetFlag(80) Then Exit Sub
         Dim mvrSaver As New SaveFileDialog
         With mvrSaver
             .Filter = "PDF files (*.pdf)|*.pdf"

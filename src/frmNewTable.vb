@@ -32,7 +32,7 @@ Public Class frmNewTable
             If _insertAt = -1 Then
                 SchemeTreeHelper.AddSchemeNode(txtTableName.Text, txtDescription.Text, "")
             Else
-                SchemeTreeHelper.InsertTableAt(txtTableName.Text, txtDescription.Text, _insertAt, "")
+                SchemeTreeHelper.AddSchemeNodeAt(txtTableName.Text, txtDescription.Text, _insertAt, "")
                 ' Advance the position so the next table added while the dialog stays open lands
                 ' after this one, keeping entry order.
                 _insertAt += 1

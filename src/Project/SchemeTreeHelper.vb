@@ -22,8 +22,7 @@ Namespace Global.Project
   End Function
 
   Public Sub AddSchemeNode(ByVal nodeName As String, ByVal tag As String, Optional ByVal remark As String = "")
-   If Resources.StringTable.CheckFlag(364) Then
-    Dim caption0 As String = frmMain.tlScheme.Columns(0).Caption
+   Dim caption0 As String = frmMain.tlScheme.Columns(0).Caption
     Dim caption1 As String = frmMain.tlScheme.Columns(1).Caption
     Dim caption2 As String = frmMain.tlScheme.Columns(2).Caption
     Dim caption3 As String = frmMain.tlScheme.Columns(3).Caption
@@ -34,11 +33,9 @@ Namespace Global.Project
     Dim caption8 As String = frmMain.tlScheme.Columns(8).Caption
     frmMain.tlScheme.Nodes.Add(New Object() {nodeName, False, remark, "", "", "", False, tag, ""})
     frmMain.tlScheme.Nodes.LastNode.SelectImageIndex = 0
-   End If
   End Sub
 
   Public Sub AddSchemeNodeAt(ByVal nodeName As String, ByVal tag As String, ByVal position As Long, Optional ByVal remark As String = "")
-   If Resources.StringTable.CheckFlag(368) Then Return
    frmMain.tlScheme.Nodes.Add(New Object() {nodeName, False, remark, "", "", "", False, tag, tag})
    frmMain.tlScheme.Nodes.LastNode.SelectImageIndex = 0
    frmMain.tlScheme.SetNodeIndex(frmMain.tlScheme.Nodes.LastNode, CInt(position))
@@ -46,7 +43,6 @@ Namespace Global.Project
   End Sub
 
   Public Sub AddChildNode(ByVal primaryKey As Boolean, ByVal fieldName As String, ByVal fieldType As String, ByVal fieldSize As String, ByVal defaultValue As String, ByVal nullable As Boolean, ByVal tag As String, ByVal remark As String)
-   If Resources.StringTable.CheckFlag(372) Then
     ' When a field is focused, the new field goes to its parent table instead of becoming a child
     ' of the field.
     If frmMain.tlScheme.FocusedNode.Level = 0 Then
@@ -60,11 +56,9 @@ Namespace Global.Project
      frmMain.tlScheme.FocusedNode.ParentNode.Nodes.LastNode.ImageIndex = 1
      frmMain.tlScheme.FocusedNode.ParentNode.Nodes.LastNode.SelectImageIndex = 1
     End If
-   End If
   End Sub
 
   Public Sub AddChildNodeAt(ByVal primaryKey As Boolean, ByVal fieldName As String, ByVal fieldType As String, ByVal fieldSize As String, ByVal defaultValue As String, ByVal nullable As Boolean, ByVal tag As String, ByVal remark As String, ByVal position As Long)
-   If Resources.StringTable.CheckFlag(376) Then Return
    If frmMain.tlScheme.FocusedNode.Level = 0 Then
     frmMain.tlScheme.FocusedNode.Nodes.Add(New Object() {frmMain.tlScheme.FocusedNode.Nodes.Count, primaryKey, fieldName, fieldType, fieldSize, defaultValue, nullable, tag, remark})
     frmMain.tlScheme.FocusedNode.Nodes.LastNode.ImageIndex = 1
@@ -79,7 +73,6 @@ Namespace Global.Project
   End Sub
 
   Public Sub ScanProjectFiles()
-   If Resources.StringTable.CheckFlag(380) Then
     ' Both tables are emptied first, so the row ids taken from Rows.Count below start again at 0
     ' on every scan.
     ScannedFiles.Rows.Clear()
@@ -126,7 +119,6 @@ Namespace Global.Project
      End If
     Next
     frmMain.beiProgressAction.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-   End If
   End Sub
 
  End Module
