@@ -108,7 +108,7 @@ Public Class clsProject
         Dim strContent As String = String.Format(ScriptResources.ProjectTemplates.ProjectFile, ProjectTitle.Trim, DataBaseName.Trim, m_tDesc.Trim, m_strSlnPath, str.Trim)
         'FileExists:
         If FileExists(Me.m_strSaveTo) Then
-            CopyFile(Me.m_strSaveTo, Me.m_strSaveTo.Replace(My.Computer.FileSystem.GetName(Me.m_strSaveTo), Now.ToString("yyyy.MM.dd @@ hh.mm.ss") & ".mzdb"))
+            CopyFile(Me.m_strSaveTo, Me.m_strSaveTo.Replace(My.Computer.FileSystem.GetName(Me.m_strSaveTo), Now.ToString("yyyy.MM.dd @@ hh.mm.ss") & ".mzdb"), True)
             WriteAllText(m_strSaveTo, strContent, False)
         Else
             WriteAllText(m_strSaveTo, strContent, False)

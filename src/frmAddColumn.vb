@@ -93,8 +93,8 @@ Public Class frmAddColumn
         Next
         ' Column Reference
         col = String.Empty
-        ' The reference is stored as "Table:Column" and stays empty unless both parts are given.
-        If cbTables.Text.Trim = "" OrElse cbColumns.Text.Trim = "" Then col = "" Else col = cbTables.Text & ":" & cbColumns.Text
+        ' The reference is stored as "Table.Column" and stays empty unless both parts are given.
+        If cbTables.Text.Trim = "" OrElse cbColumns.Text.Trim = "" Then col = "" Else col = cbTables.Text & "." & cbColumns.Text
         ' -1 appends the column at the end. Otherwise it is inserted at InsertAt, which then
         ' advances so the next column from this dialog follows it. For example, 3 places it at 3
         ' and the next one at 4.

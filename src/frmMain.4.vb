@@ -235,7 +235,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub OnAddColumnClick(sender As Object, e As ItemClickEventArgs) Handles bbiAddColumn.ItemClick
+    Private Sub OnAddColumnClick(sender As Object, e As ItemClickEventArgs) Handles bbiAddColumn.ItemClick, bbiNewColumnPup.ItemClick
         Dim AddColumn As New frmAddColumn
         AddColumn.ShowDialog()
     End Sub

@@ -96,7 +96,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub OpenProjectFolder(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiProjectPath.ItemClick
-        If bbiProjectPath.Caption.Trim = "   ||  Project  >> " Then
+        If SchemeTreeHelper.Project.SaveTo = "" Then
             XtraMessageBox.Show(" There is no project opened. Please, create a new project or open an existing one ! ", "Easy Database Schema", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If

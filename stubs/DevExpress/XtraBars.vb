@@ -181,6 +181,7 @@ Namespace DevExpress.XtraBars
             End If
             view.Enabled = item.Enabled
             view.Available = item.Visibility <> BarItemVisibility.Never
+            If progress IsNot Nothing Then progress.ProgressBar.Visible = view.Available
         End Sub
     End Module
 End Namespace

@@ -117,14 +117,13 @@ Namespace DevExpress.XtraTreeList
                 Next
             End If
             If nextFocus Is Nothing Then nextFocus = first.ParentNode
-            m_Updating = True
             For Each node As TreeListNode In doomed
                 node.OwnerCollection.RemoveNode(node)
             Next
-            m_Updating = False
-            m_Focused = Nothing
+            Dim old As TreeListNode = m_Focused
+            m_Focused = nextFocus
             RefreshRows()
-            FocusedNode = nextFocus
+            If old IsNot nextFocus Then RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(old, nextFocus))
         End Sub
 
         ''' <summary>Lays the nodes out again; called whenever nodes are added, removed or moved.</summary>
@@ -134,7 +133,11 @@ Namespace DevExpress.XtraTreeList
             m_Updating = True
             m_Flat.Clear()
             Flatten(m_Nodes)
-            If m_Focused IsNot Nothing AndAlso Not m_Flat.Contains(m_Focused) Then m_Focused = Nothing
+            Dim lost As TreeListNode = Nothing
+            If m_Focused IsNot Nothing AndAlso Not m_Flat.Contains(m_Focused) Then
+                lost = m_Focused
+                m_Focused = Nothing
+            End If
             Rows.Clear()
             For Each node As TreeListNode In m_Flat
                 Dim r As Integer = Rows.Add()
@@ -144,7 +147,14 @@ Namespace DevExpress.XtraTreeList
                 If MyBase.Columns.Count > 0 Then Rows(r).Cells(0).Style.Padding = New Padding(node.Level * 16, 0, 0, 0)
             Next
             m_Updating = False
-            ShowFocus()
+            ' As in the real tree list, a tree with nodes always has a focused node.
+            If m_Focused Is Nothing AndAlso (m_Flat.Count > 0 OrElse lost IsNot Nothing) Then
+                m_Focused = m_Flat.FirstOrDefault()
+                ShowFocus()
+                RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(lost, m_Focused))
+            Else
+                ShowFocus()
+            End If
         End Sub
 
         Friend Function RowOf(node As TreeListNode) As Integer

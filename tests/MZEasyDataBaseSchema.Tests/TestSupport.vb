@@ -23,16 +23,23 @@ Friend Module TestSupport
     ''' fill in and answer the dialogs that the code under test shows.
     ''' </summary>
     Public Sub OnDialogs(ParamArray actions As Action(Of Form)())
-        Dim pending As New Queue(Of Action(Of Form))(actions)
-        Dim seen As New HashSet(Of Form)
+        ' Windows already open (the one whose action made this call, say) are not handed on.
+        WatchDialogs(New Queue(Of Action(Of Form))(actions), New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)))
+    End Sub
+
+    ' A timer does not tick again while its own Tick runs, so each dialog gets a new timer that
+    ' already watches for the next one before the action (which may open it) runs.
+    Private Sub WatchDialogs(pending As Queue(Of Action(Of Form)), seen As HashSet(Of Form))
+        If pending.Count = 0 Then Return
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If pending.Count > 0 AndAlso f.Modal AndAlso f.Visible AndAlso seen.Add(f) Then
-                                           pending.Dequeue()(f)
-                                       End If
-                                   Next
-                                   If pending.Count = 0 Then timer.Stop()
+                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f))
+                                   If dialog Is Nothing Then Return
+                                   timer.Dispose()
+                                   seen.Add(dialog)
+                                   Dim action As Action(Of Form) = pending.Dequeue()
+                                   WatchDialogs(pending, seen)
+                                   action(dialog)
                                End Sub
         timer.Start()
     End Sub
@@ -41,6 +48,26 @@ Friend Module TestSupport
     Public Function Answer(result As DialogResult) As Action(Of Form)
         Return Sub(f) f.DialogResult = result
     End Function
+
+    ''' <summary>Types a file's full path into a file dialog and accepts it.</summary>
+    Public Function ChooseFile(fileName As String) As Action(Of Form)
+        Return Sub(f)
+                   AllControls(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                   CType(f.AcceptButton, Button).PerformClick()
+               End Sub
+    End Function
+
+    Private Function AllControls(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) New Control() {c}.Concat(AllControls(c)))
+    End Function
+
+    ''' <summary>
+    ''' One tick of the main form's timer: the tree is copied into the project, and the title,
+    ''' counts and ribbon state are refreshed.
+    ''' </summary>
+    Public Sub Tick(main As MZEasyDataBaseSchema.frmMain)
+        GetType(System.Windows.Forms.Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.tmrTimer, {EventArgs.Empty})
+    End Sub
 
     ''' <summary>The control of this name on the form, however deep.</summary>
     Public Function Find(Of T As Control)(parent As Control, name As String) As T
