@@ -230,6 +230,9 @@ Namespace DevExpress.XtraEditors
                 Return m_Owner.Items(m_Index)
             End Get
         End Property
+        Public Overrides Function ToString() As String
+            Return Convert.ToString(Value)
+        End Function
     End Class
 
     Public Class CheckedListBoxItemCollection
