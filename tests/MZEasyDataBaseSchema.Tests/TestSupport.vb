@@ -20,11 +20,12 @@ Friend Module TestSupport
 
     ''' <summary>
     ''' Hands each modal window that opens from now on to the next action, in order: the actions
-    ''' fill in and answer the dialogs that the code under test shows.
+    ''' fill in and answer the dialogs that the code under test shows. Windows open already are
+    ''' not handed on, so an action may call this again for the dialogs its window opens.
     ''' </summary>
     Public Sub OnDialogs(ParamArray actions As Action(Of Form)())
         Dim pending As New Queue(Of Action(Of Form))(actions)
-        Dim seen As New HashSet(Of Form)
+        Dim seen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form))
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
