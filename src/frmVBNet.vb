@@ -6,7 +6,7 @@ Partial Public Class frmVBNet
         Me.Close()
     End Sub
 
-    Private Sub FrmVBNetLoad(sender As Object, e As EventArgs)
+    Private Sub FrmVBNetLoad(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.WindowState = FormWindowState.Maximized
 
         ' Each list entry is column 0 of a top-level scheme node. The lookup in ShowTableColumns
