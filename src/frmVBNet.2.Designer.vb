@@ -121,7 +121,7 @@ Partial Class frmVBNet
         '
         Me.RadioGroup2.Location = New System.Drawing.Point(266, 12)
         Me.RadioGroup2.Name = "RadioGroup2"
-        Me.RadioGroup2.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "SourceCode"), New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "SQL Server"), New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Oracle"), New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "DB2")})
+        Me.RadioGroup2.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Add"), New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Edit"), New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Delete"), New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Find Duplicate"), New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Find Duplicates")})
         Me.RadioGroup2.Size = New System.Drawing.Size(688, 25)
         Me.RadioGroup2.StyleController = Me.LayoutControl1
         Me.RadioGroup2.TabIndex = 12
