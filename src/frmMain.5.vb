@@ -53,15 +53,15 @@ Partial Public Class frmMain
         ' Clearing first lets this run again without Columns.Add throwing on a duplicate column
         ' name.
         SchemeTreeHelper.ScannedFiles.Columns.Clear()
-        SchemeTreeHelper.ScannedFiles.Columns.Add("Name", Type.GetType("System.String"))
-        SchemeTreeHelper.ScannedFiles.Columns.Add("IsIsoDate", Type.GetType("System.Boolean"))
+        SchemeTreeHelper.ScannedFiles.Columns.Add("ID", Type.GetType("System.Int32"))
+        SchemeTreeHelper.ScannedFiles.Columns.Add("G_NAME", Type.GetType("System.String"))
 
         'Tables Column Schema'
         SchemeTreeHelper.MatchedEntries.Columns.Clear()
+        SchemeTreeHelper.MatchedEntries.Columns.Add("ID", Type.GetType("System.Int32"))
+        SchemeTreeHelper.MatchedEntries.Columns.Add("G_NAME", Type.GetType("System.String"))
         SchemeTreeHelper.MatchedEntries.Columns.Add("Name", Type.GetType("System.String"))
-        SchemeTreeHelper.MatchedEntries.Columns.Add("IsIsoDate", Type.GetType("System.Boolean"))
-        SchemeTreeHelper.MatchedEntries.Columns.Add("Size", Type.GetType("System.Boolean"))
-        SchemeTreeHelper.MatchedEntries.Columns.Add("Type", Type.GetType("System.Boolean"))
+        SchemeTreeHelper.MatchedEntries.Columns.Add("TableName", Type.GetType("System.String"))
     End Sub
     Private Sub SaveSkinSelection(e As Object, n As DevExpress.XtraBars.Ribbon.GalleryItemClickEventArgs) Handles rgbiSkins.GalleryItemClick
         ' The clicked item's caption is what InitApplication reads back as the skin name at the

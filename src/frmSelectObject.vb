@@ -28,7 +28,7 @@ Public Class frmSelectObject
 
     Private Sub dgv01_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles dgv01.FocusedRowChanged
         Try
-            Project.SchemeTreeHelper.MatchedEntries.DefaultView.RowFilter = "G_NAME=" & dgv01.GetDataRow(dgv01.FocusedRowHandle).Item(1) & ")"
+            Project.SchemeTreeHelper.MatchedEntries.DefaultView.RowFilter = "G_NAME='" & dgv01.GetDataRow(dgv01.FocusedRowHandle).Item(1) & "'"
         Catch ex As Exception
 
         End Try
