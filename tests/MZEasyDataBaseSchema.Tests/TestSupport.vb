@@ -24,7 +24,8 @@ Friend Module TestSupport
     ''' </summary>
     Public Sub OnDialogs(ParamArray actions As Action(Of Form)())
         Dim pending As New Queue(Of Action(Of Form))(actions)
-        Dim seen As New HashSet(Of Form)
+        ' Windows already showing (such as the one whose handler opens the dialogs) are not handed on.
+        Dim seen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible))
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
