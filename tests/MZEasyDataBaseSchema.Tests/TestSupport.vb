@@ -13,6 +13,11 @@ Friend Module TestSupport
 
     ''' <summary>A fresh main form and an empty project, as at a start with no project.</summary>
     Public Function NewMainForm() As MZEasyDataBaseSchema.frmMain
+        ' Dialog watchers that an earlier test left waiting must not answer this test's dialogs.
+        For Each timer As System.Windows.Forms.Timer In s_Watchers.ToList()
+            timer.Dispose()
+        Next
+        s_Watchers.Clear()
         MZEasyDataBaseSchema.My.MyProject.Forms.frmMain = Nothing
         Global.Project.SchemeTreeHelper.Project = New MZEasyDataBaseSchema.clsProject()
         Return MZEasyDataBaseSchema.My.MyProject.Forms.frmMain
@@ -32,16 +37,25 @@ Friend Module TestSupport
     Private Sub WatchDialogs(pending As Queue(Of Action(Of Form)), seen As HashSet(Of Form))
         If pending.Count = 0 Then Return
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        s_Watchers.Add(timer)
         AddHandler timer.Tick, Sub()
                                    Dim dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f))
                                    If dialog Is Nothing Then Return
                                    timer.Dispose()
+                                   s_Watchers.Remove(timer)
                                    seen.Add(dialog)
                                    Dim action As Action(Of Form) = pending.Dequeue()
                                    WatchDialogs(pending, seen)
                                    action(dialog)
                                End Sub
         timer.Start()
+    End Sub
+
+    Private ReadOnly s_Watchers As New List(Of System.Windows.Forms.Timer)
+
+    ''' <summary>Clicks a button of the main form, which the tests never show.</summary>
+    Public Sub Press(button As Button)
+        GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
     End Sub
 
     ''' <summary>Answers a message box (or closes any dialog) with this result.</summary>
