@@ -14,7 +14,8 @@ Public Class frmRegisterEmail
 
     Private Sub frmRegisterEmail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.WindowState = FormWindowState.Maximized
-        wbForm.Navigate("http://registration.example/Software.aspx")
+        ' The page's address is the setting RegistrationPage in the program's configuration file.
+        wbForm.Navigate(If(System.Configuration.ConfigurationManager.AppSettings("RegistrationPage"), "http://registration.example/Software.aspx"))
     End Sub
 
     Private Sub wbForm_ProgressChanged(sender As Object, e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles wbForm.ProgressChanged
