@@ -224,6 +224,8 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Class RibbonForm
         Inherits Form
+        ''' <summary>Kept as a plain setting: the designer's sizes are used as they are, unscaled.</summary>
+        Public Shadows Property AutoScaleMode As AutoScaleMode
         Public Property Ribbon As RibbonControl
         Public Property StatusBar As RibbonStatusBar
     End Class
@@ -319,8 +321,8 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         Private Function CreateGroupView(group As RibbonPageGroup) As GroupBox
-            Dim box As New GroupBox With {.Text = group.Text, .Height = 86}
-            Dim strip As New ToolStrip With {.Location = New Point(4, 20), .GripStyle = ToolStripGripStyle.Hidden, .CanOverflow = False, .Dock = DockStyle.None}
+            Dim box As New GroupBox With {.Text = group.Text, .Height = 58}
+            Dim strip As New ToolStrip With {.Location = New Point(4, 18), .GripStyle = ToolStripGripStyle.Hidden, .CanOverflow = False, .Dock = DockStyle.None}
             For Each item As BarItem In group.ItemLinks
                 strip.Items.Add(BarItemViews.CreateView(item))
             Next

@@ -18,6 +18,8 @@ Namespace DevExpress.XtraEditors
 
     Public Class XtraForm
         Inherits Form
+        ''' <summary>Kept as a plain setting: the designer's sizes are used as they are, unscaled.</summary>
+        Public Shadows Property AutoScaleMode As AutoScaleMode
     End Class
 
     Public NotInheritable Class XtraMessageBox
