@@ -71,6 +71,21 @@ Namespace DevExpress.Utils
         Public ReadOnly Property Key As Keys
     End Class
 
+    ''' <summary>A list that tells when an item is added, with the AddRange the designer files call.</summary>
+    Public Class ItemCollection(Of T)
+        Inherits Collections.ObjectModel.Collection(Of T)
+        Public Event ItemAdded(item As T)
+        Public Sub AddRange(items As T())
+            For Each item As T In items
+                Add(item)
+            Next
+        End Sub
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            MyBase.InsertItem(index, item)
+            RaiseEvent ItemAdded(item)
+        End Sub
+    End Class
+
     Public Class ImageCollectionStreamer
     End Class
 

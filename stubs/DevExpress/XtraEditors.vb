@@ -88,7 +88,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function CreateProperties() As RepositoryItemTextEdit
             Dim props As New RepositoryItemButtonEdit(Me)
             AddHandler props.ButtonClick, Sub(s, e) RaiseEvent ButtonClick(Me, e)
-            AddHandler props.Buttons.ButtonAdded, AddressOf AddButton
+            AddHandler props.Buttons.ItemAdded, AddressOf AddButton
             Return props
         End Function
         Public Shadows ReadOnly Property Properties As RepositoryItemButtonEdit
@@ -383,17 +383,7 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Public Class EditorButtonCollection
-        Inherits Collections.ObjectModel.Collection(Of EditorButton)
-        Friend Event ButtonAdded(button As EditorButton)
-        Public Sub AddRange(buttons As EditorButton())
-            For Each b As EditorButton In buttons
-                Add(b)
-            Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As EditorButton)
-            MyBase.InsertItem(index, item)
-            RaiseEvent ButtonAdded(item)
-        End Sub
+        Inherits ItemCollection(Of EditorButton)
     End Class
 
     Public Class RadioGroupItem
@@ -408,17 +398,7 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Public Class RadioGroupItemCollection
-        Inherits Collections.ObjectModel.Collection(Of RadioGroupItem)
-        Friend Event ItemAdded(item As RadioGroupItem)
-        Public Sub AddRange(items As RadioGroupItem())
-            For Each i As RadioGroupItem In items
-                Add(i)
-            Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As RadioGroupItem)
-            MyBase.InsertItem(index, item)
-            RaiseEvent ItemAdded(item)
-        End Sub
+        Inherits ItemCollection(Of RadioGroupItem)
     End Class
 End Namespace
 

@@ -417,12 +417,7 @@ Namespace DevExpress.XtraTreeList.Columns
     End Class
 
     Public Class TreeListColumnCollection
-        Inherits Collections.ObjectModel.Collection(Of TreeListColumn)
-        Public Sub AddRange(columns As TreeListColumn())
-            For Each c As TreeListColumn In columns
-                Add(c)
-            Next
-        End Sub
+        Inherits ItemCollection(Of TreeListColumn)
         Protected Overrides Sub InsertItem(index As Integer, item As TreeListColumn)
             MyBase.InsertItem(index, item)
             For i As Integer = 0 To Count - 1
