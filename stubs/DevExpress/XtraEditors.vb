@@ -153,7 +153,7 @@ Namespace DevExpress.XtraEditors
 
     Public Class SimpleButton
         Inherits Button
-        Private Shared ReadOnly s_ToolTips As New ToolTip
+        Private Shared ReadOnly s_ToolTips As New ToolTip With {.ShowAlways = True}
         Private m_ToolTip As String = ""
         Public Property StyleController As Object
         Public Property ImageLocation As ImageLocation
