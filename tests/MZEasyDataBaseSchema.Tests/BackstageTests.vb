@@ -5,29 +5,6 @@ Public Class BackstageTests
     Private ReadOnly m_Folder As String = Path.Combine(Path.GetTempPath(), "mzdb" & Guid.NewGuid.ToString("N"))
     Private ReadOnly m_SkinFile As String = Path.Combine(ProgramFolder, "skin.ini")
 
-    ''' <summary>
-    ''' Starts the program in its own process with Mono tracing the calls of this method (inlining
-    ''' off, so no call is skipped), waits for a window, and returns the trace: each call with its
-    ''' arguments.
-    ''' </summary>
-    Private Function TracedStart(method As String, window As String) As String
-        Dim info As New ProcessStartInfo("mono", "-O=-inline --trace=M:" & method & " """ & Path.Combine(ProgramFolder, "MZEasyDataBaseSchema.exe") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = ProgramFolder}
-        info.EnvironmentVariables("MONO_IOMAP") = "all"
-        Using program As Process = Process.Start(info)
-            Try
-                Assert.True(WaitForWindow(window))
-            Finally
-                program.Kill()
-            End Try
-            Return program.StandardOutput.ReadToEnd()
-        End Using
-    End Function
-
-    ''' <summary>The record a successful registration leaves beside the program.</summary>
-    Private Sub WriteRegistrationRecord()
-        File.WriteAllText(Path.Combine(ProgramFolder, "registration.ini"), SchemeTreeHelper.EncryptText(Environment.MachineName))
-    End Sub
-
     <Fact>
     Public Sub FirstStartOpensTheRegistrationPageTheSettingNames()
         Dim config As String = Path.Combine(ProgramFolder, "MZEasyDataBaseSchema.exe.config")
@@ -36,6 +13,8 @@ Public Class BackstageTests
         File.Delete(Path.Combine(ProgramFolder, "registration.ini"))
         Try
             Assert.Contains(":http://localhost:8085/Software.aspx]", TracedStart("System.Windows.Forms.WebBrowser:Navigate", "Registration Form"))
+            ' The placeholder record that keeps the prompt coming until a registration succeeds.
+            Assert.Equal(gConstants.SharedEmailAddress, SchemeTreeHelper.DecryptText(File.ReadAllText(Path.Combine(ProgramFolder, "registration.ini"))))
         Finally
             File.WriteAllText(config, original)
         End Try
@@ -124,11 +103,5 @@ Public Class BackstageTests
         Finally
             File.WriteAllText(m_SkinFile, original)
         End Try
-    End Sub
-
-    <Fact>
-    Public Sub EveryStartShowsTheRefusingChecksMessageAsReadableText()
-        WriteRegistrationRecord()
-        Assert.Contains(":There is an Issue with Your License. Please Contact @support (https://support.example/contact) To Complete your License Verification])", TracedStart("System.Windows.Forms.Label:set_Text", "License"))
     End Sub
 End Class

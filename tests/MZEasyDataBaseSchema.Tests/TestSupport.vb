@@ -88,12 +88,33 @@ Friend Module TestSupport
         Return CType(parent.Controls.Find(name, True).First(), T)
     End Function
 
-    ''' <summary>Starts the program as its users do, in its own process on this display.</summary>
-    Public Function StartProgram(ParamArray args As String()) As Process
-        Dim info As New ProcessStartInfo("mono", """" & Path.Combine(ProgramFolder, "MZEasyDataBaseSchema.exe") & """ " & String.Join(" ", args.Select(Function(a) """" & a & """"))) With {.UseShellExecute = False, .WorkingDirectory = ProgramFolder}
+    ''' <summary>
+    ''' Starts the program as its users do, in its own process on this display, with Mono writing
+    ''' each call of the traced method (inlining off, so that no call is skipped) and its arguments
+    ''' to the process's output.
+    ''' </summary>
+    Public Function StartProgram(traced As String, ParamArray args As String()) As Process
+        Dim info As New ProcessStartInfo("mono", "-O=-inline --trace=M:" & traced & " """ & Path.Combine(ProgramFolder, "MZEasyDataBaseSchema.exe") & """ " & String.Join(" ", args.Select(Function(a) """" & a & """"))) With {.UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = ProgramFolder}
         info.EnvironmentVariables("MONO_IOMAP") = "all"
         Return Process.Start(info)
     End Function
+
+    ''' <summary>Starts the program, waits for a window, ends it and returns the trace of the method.</summary>
+    Public Function TracedStart(traced As String, window As String) As String
+        Using program As Process = StartProgram(traced)
+            Try
+                Assert.True(WaitForWindow(window))
+            Finally
+                program.Kill()
+            End Try
+            Return program.StandardOutput.ReadToEnd()
+        End Using
+    End Function
+
+    ''' <summary>The record a successful registration leaves beside the program.</summary>
+    Public Sub WriteRegistrationRecord()
+        File.WriteAllText(Path.Combine(ProgramFolder, "registration.ini"), Global.Project.SchemeTreeHelper.EncryptText(Environment.MachineName))
+    End Sub
 
     ''' <summary>Waits until a window whose title holds this text is on the display.</summary>
     Public Function WaitForWindow(title As String, Optional seconds As Integer = 30) As Boolean
