@@ -132,9 +132,7 @@ End Namespace
 Namespace DevExpress.XtraSplashScreen
     Public Class SplashScreenManager
         Inherits Component
-        Private ReadOnly m_FormType As Type
         Public Sub New(parentForm As Form, formType As Type, useFadeIn As Boolean, useFadeOut As Boolean)
-            m_FormType = formType
         End Sub
     End Class
 End Namespace
