@@ -54,7 +54,7 @@ Public Class frmCreateSQLScript
                     sb.AppendLine("GO")
                     sb.AppendLine()
 
-                    sb.AppendLine(String.Format("CREATE TABLE [{0}]", SchemeTreeHelper.Project.Tables(t).Name))
+                    sb.AppendLine(String.Format("CREATE TABLE [{0}] (", SchemeTreeHelper.Project.Tables(t).Name))
                     Dim tb = SchemeTreeHelper.Project.Tables(t)
                     For c = 0 To SchemeTreeHelper.Project.Tables(t).Columns.Count - 1
                         Dim cl = SchemeTreeHelper.Project.Tables(t).Columns(c)

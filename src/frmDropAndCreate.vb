@@ -82,9 +82,9 @@ Public Class frmDropAndCreate
                 If Project.SchemeTreeHelper.Project.Tables.Item(intCounter).Description <> String.Empty Then
 
                     ' Level 0 is always the dbo schema.
-                    strScript.AppendLine(String.Format("EXECUTE sp_addextendedproperty @name = N'MS_Description', @value = '{0}', @level0type = N'SCHEMA', " & _
+                    strScript.AppendLine(String.Format("EXECUTE sp_addextendedproperty @name = N'MS_Description', @value = '{1}', @level0type = N'SCHEMA', " & _
                                                        "@level0name = N'dbo', @level1type = N'TABLE', @level1name = N'{0}'", _
-                                                       Project.SchemeTreeHelper.Project.Tables.Item(intCounter).Name))
+                                                       Project.SchemeTreeHelper.Project.Tables.Item(intCounter).Name, Project.SchemeTreeHelper.Project.Tables.Item(intCounter).Description))
                     strScript.AppendLine()
                     strScript.AppendLine("GO")
                     strScript.AppendLine()
@@ -95,10 +95,10 @@ Public Class frmDropAndCreate
                 For intCounterRel = 0 To Project.SchemeTreeHelper.Project.Tables.Item(intCounter).Columns.Count - 1
 
                     If Project.SchemeTreeHelper.Project.Tables.Item(intCounter).Columns(intCounterRel).Description <> String.Empty Then
-                        strScript.AppendLine(String.Format("EXECUTE sp_addextendedproperty @name = N'MS_Description', @value = '{0}', " & _
+                        strScript.AppendLine(String.Format("EXECUTE sp_addextendedproperty @name = N'MS_Description', @value = '{2}', " & _
                                                            "@level0type = N'SCHEMA', @level0name = N'dbo', @level1type = N'TABLE', @level1name = N'{0}', " & _
                                                            "@level2type = N'COLUMN', @level2name = N'{1}'", _
-                                                           Project.SchemeTreeHelper.Project.Tables.Item(intCounter).Name, Project.SchemeTreeHelper.Project.Tables.Item(intCounter).Columns(intCounterRel).Name))
+                                                           Project.SchemeTreeHelper.Project.Tables.Item(intCounter).Name, Project.SchemeTreeHelper.Project.Tables.Item(intCounter).Columns(intCounterRel).Name, Project.SchemeTreeHelper.Project.Tables.Item(intCounter).Columns(intCounterRel).Description))
                         strScript.AppendLine()
                         strScript.AppendLine("GO")
                         strScript.AppendLine()

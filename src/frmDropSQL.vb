@@ -59,9 +59,7 @@ Public Class frmDropSQL
         ' are not moved later.
         For i As Integer = 0 To CheckedListBoxControl1.ItemCount - 1
             If CheckedListBoxControl1.GetItemChecked(i) = True Then
-                ' The item's text goes after DROP as it stands, unquoted, so each top-level node's
-                ' first column must already read as an object type and name.
-                DBDropScript.AppendLine("DROP " & CheckedListBoxControl1.Items(i).ToString())
+                DBDropScript.AppendLine("DROP TABLE [" & CheckedListBoxControl1.Items(i).ToString() & "]")
                 DBDropScript.AppendLine("GO")
                 DBDropScript.AppendLine()
             End If

@@ -201,7 +201,7 @@ Partial Class frmEditColumn
         Me.cb00DataTypes.Location = New System.Drawing.Point(78, 24)
         Me.cb00DataTypes.Name = "cb00DataTypes"
         Me.cb00DataTypes.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.cb00DataTypes.Properties.Items.AddRange(New Object() {"bigint", "binary", "bit", "char", "date", "datetime", "datetime2", "decimal", "float", "image", "int", "money", "nchar", "ntext", "numeric", "nvarchar", "real", "smalldatetime", "smallint", "smallmoney", "text", "time", "time", "timestamp", "tinyint", "varbinary", "varchar"})
+        Me.cb00DataTypes.Properties.Items.AddRange(New Object() {"bigint", "binary", "bit", "char", "date", "datetime", "datetime2", "decimal", "float", "image", "int", "money", "nchar", "ntext", "numeric", "nvarchar", "real", "smalldatetime", "smallint", "smallmoney", "text", "time", "timestamp", "tinyint", "varbinary", "varchar"})
         Me.cb00DataTypes.Size = New System.Drawing.Size(171, 20)
         Me.cb00DataTypes.TabIndex = 0
         '

@@ -27,7 +27,7 @@ Public Class frmModule
 
         ' An empty tree still yields the headers, just with no per-table entries.
         For Each stn As DevExpress.XtraTreeList.Nodes.TreeListNode In frmMain.tlScheme.Nodes
-            vpfSub.AppendLine("Private " & stn.GetValue(0) & "()" & vbCrLf & vbTab & vbTab & "'Load Table " & stn.GetValue(0) & vbCrLf & "End Sub")
+            vpfSub.AppendLine("Private Sub " & stn.GetValue(0) & "()" & vbCrLf & vbTab & vbTab & "'Load Table " & stn.GetValue(0) & vbCrLf & "End Sub")
         Next
 
         Dim vpfDeclaration As New Text.StringBuilder
@@ -55,7 +55,7 @@ Public Class frmModule
 
         Dim vpfMethod As New Text.StringBuilder
         For Each stn As DevExpress.XtraTreeList.Nodes.TreeListNode In frmMain.tlScheme.Nodes
-            vpfMethod.AppendLine("Private Sub Refresh_" & stn.GetValue(0) & "()" & vbCrLf & vbTab & vbTab & "'Load Your code At " & stn.GetValue(0))
+            vpfMethod.AppendLine("Private Sub Refresh_" & stn.GetValue(0) & "()" & vbCrLf & vbTab & vbTab & "'Load Your code At " & stn.GetValue(0) & vbCrLf & "End Sub")
         Next
         ' Argument order must match the placeholders {0} to {8} in the PublicModule template, so
         ' reordering either side shifts sections.

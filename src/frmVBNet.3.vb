@@ -152,7 +152,7 @@ Partial Public Class frmVBNet
                 If tlColumns.Nodes(i).GetValue(5) = True Then
                     ' The comma goes in front of every entry after the first, so the last entry
                     ' never ends with a comma.
-                    zInsertValues2.Add(IIf(zInsertValues2.Count > 0, ", " & vbNewLine, "") & String.Format("[{0}] = @{0}", lstTables.SelectedItem, tlColumns.Nodes(i).GetValue(0)))
+                    zInsertValues2.Add(IIf(zInsertValues2.Count > 0, ", " & vbNewLine, "") & String.Format("[{1}] = @{1}", lstTables.SelectedItem, tlColumns.Nodes(i).GetValue(0)))
                 End If
             Next
 
@@ -189,7 +189,7 @@ Partial Public Class frmVBNet
             For i As Integer = zWhereInt To tlColumns.Nodes.Count - 1
                 If tlColumns.Nodes(i).GetValue(5) = True Then
 
-                    zInsertValues2.Add(IIf(zInsertValues2.Count > 0, ", " & vbNewLine, "") & String.Format("[{0}] = @{0}", lstTables.SelectedItem, tlColumns.Nodes(i).GetValue(0)))
+                    zInsertValues2.Add(IIf(zInsertValues2.Count > 0, ", " & vbNewLine, "") & String.Format("[{1}] = @{1}", lstTables.SelectedItem, tlColumns.Nodes(i).GetValue(0)))
 
                 End If
             Next

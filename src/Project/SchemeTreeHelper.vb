@@ -36,7 +36,7 @@ Namespace Global.Project
   End Sub
 
   Public Sub AddSchemeNodeAt(ByVal nodeName As String, ByVal tag As String, ByVal position As Long, Optional ByVal remark As String = "")
-   frmMain.tlScheme.Nodes.Add(New Object() {nodeName, False, remark, "", "", "", False, tag, tag})
+   frmMain.tlScheme.Nodes.Add(New Object() {nodeName, False, remark, "", "", "", False, tag, ""})
    frmMain.tlScheme.Nodes.LastNode.SelectImageIndex = 0
    frmMain.tlScheme.SetNodeIndex(frmMain.tlScheme.Nodes.LastNode, CInt(position))
    frmMain.tlScheme.FocusedNode = frmMain.tlScheme.Nodes(CInt(position + 1L))

@@ -81,8 +81,8 @@ Public Class ScriptTests
         Assert.Contains("Public Module DataBaseModule", seen.Both)
         Assert.Contains("Public Function LoadCustomers() As DataTable", seen.Both)
         Assert.Contains("Return LoadTable(""Orders"")", seen.Both)
-        Assert.Contains("Private Customers()", seen.Both)
-        Assert.Contains("Private Sub Refresh_Orders()" & vbCrLf & vbTab & vbTab & "'Load Your code At Orders", seen.Both)
+        Assert.Contains("Private Sub Customers()" & vbCrLf & vbTab & vbTab & "'Load Table Customers" & vbCrLf & "End Sub", seen.Both)
+        Assert.Contains("Private Sub Refresh_Orders()" & vbCrLf & vbTab & vbTab & "'Load Your code At Orders" & vbCrLf & "End Sub", seen.Both)
         Assert.Equal("Copy to Clipboard", seen.Warning)
     End Sub
 
@@ -102,7 +102,7 @@ Public Class ScriptTests
     Public Sub CreateScriptWritesTheTickedTables()
         Dim seen = Use(m_Main.bbiCreateSql, "FastColoredTextBox1", "btnMakeCode")
         Assert.Equal("Customers,Orders", seen.Listed)
-        Assert.Contains("CREATE TABLE [Orders]" & vbLf & vbTab & "[OrderID] [int] IDENTITY(100,1) NOT NULL ," & vbLf & vbTab & "[CustomerID] [int]  NOT NULL ," & vbLf & vbTab & "[Total] [decimal] (18,2) NULL ," & vbLf &
+        Assert.Contains("CREATE TABLE [Orders] (" & vbLf & vbTab & "[OrderID] [int] IDENTITY(100,1) NOT NULL ," & vbLf & vbTab & "[CustomerID] [int]  NOT NULL ," & vbLf & vbTab & "[Total] [decimal] (18,2) NULL ," & vbLf &
                         "CONSTRAINT [Orders_PK] PRIMARY KEY CLUSTERED" & vbLf & "(" & vbLf & "[OrderID] ASC" & vbLf & ")" & vbLf & ")ON [PRIMARY]", seen.Orders.Replace(vbCr, ""))
         Assert.Contains("N'Sum to pay', N'SCHEMA', N'dbo', 'TABLE', N'Orders', N'COLUMN', N'Total'", seen.Orders)
         Assert.DoesNotContain("Customers", seen.Orders)
@@ -114,8 +114,8 @@ Public Class ScriptTests
     Public Sub DropScriptDropsTheTickedTables()
         Dim seen = Use(m_Main.bbiDrop, "FastColoredTextBox1", "btnMakeCode", "btnSave")
         Assert.Equal("Customers,Orders", seen.Listed)
-        Assert.Equal("USE [ShopDb]|GO||DROP Orders|GO||", seen.Orders.Replace(vbCr, "").Replace(vbLf, "|"))
-        Assert.Contains("DROP Customers", seen.Both)
+        Assert.Equal("USE [ShopDb]|GO||DROP TABLE [Orders]|GO||", seen.Orders.Replace(vbCr, "").Replace(vbLf, "|"))
+        Assert.Contains("DROP TABLE [Customers]", seen.Both)
         Assert.Equal("Copy to Clipboard", seen.Warning)
     End Sub
 
@@ -123,11 +123,11 @@ Public Class ScriptTests
     Public Sub DescriptionsScriptDescribesTheTickedTables()
         Dim seen = Use(m_Main.bbiDropAndCreate, "FastColoredTextBox1", "btnMake", "btnSave")
         Assert.Equal("Customers,Orders", seen.Listed)
-        Assert.Contains("@value = 'Orders', @level0type = N'SCHEMA', @level0name = N'dbo', @level1type = N'TABLE', @level1name = N'Orders'" & vbLf, seen.Orders.Replace(vbCr, ""))
-        Assert.Contains("@value = 'Orders', @level0type = N'SCHEMA', @level0name = N'dbo', @level1type = N'TABLE', @level1name = N'Orders', @level2type = N'COLUMN', @level2name = N'Total'", seen.Orders)
+        Assert.Contains("@value = 'What was bought', @level0type = N'SCHEMA', @level0name = N'dbo', @level1type = N'TABLE', @level1name = N'Orders'" & vbLf, seen.Orders.Replace(vbCr, ""))
+        Assert.Contains("@value = 'Sum to pay', @level0type = N'SCHEMA', @level0name = N'dbo', @level1type = N'TABLE', @level1name = N'Orders', @level2type = N'COLUMN', @level2name = N'Total'", seen.Orders)
         Assert.Contains("-- Insert data into Orders table", seen.Orders)
         Assert.DoesNotContain("Customers", seen.Orders)
-        Assert.Contains("@value = 'Customers'", seen.Both)
+        Assert.Contains("@value = 'Customer number', @level0type = N'SCHEMA', @level0name = N'dbo', @level1type = N'TABLE', @level1name = N'Customers', @level2type = N'COLUMN', @level2name = N'ID'", seen.Both)
         Assert.Equal("", seen.Warning)
     End Sub
 End Class

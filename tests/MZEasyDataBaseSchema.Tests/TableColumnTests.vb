@@ -83,9 +83,13 @@ Public Class TableColumnTests
     Public Sub InsertTableTakesTheFocusedTablesPlace()
         AddTable("Customers")
         AddTable("Orders")
-        OnDialogs(NewTable("Items", closeAfter:=True))
+        OnDialogs(Sub(f)
+                      Find(Of TextEdit)(f, "txtDescription").Text = "Things sold"
+                      NewTable("Items", closeAfter:=True)(f)
+                  End Sub)
         m_Main.bbiInsertTable.PerformClick()
         Assert.Equal("Customers,Items,Orders", Names(m_Main.tlScheme.Nodes, 0))
+        Assert.Equal({"Things sold", ""}, {m_Main.tlScheme.Nodes(1).GetValue(7), m_Main.tlScheme.Nodes(1).GetValue(8)})
     End Sub
 
     <Fact>
@@ -164,6 +168,12 @@ Public Class TableColumnTests
         m_Main.tlScheme.FocusedNode = customers.Nodes(0)
         OnDialogs(Sub(f)
                       Assert.Equal({"Orders", "Id"}, {Find(Of ComboBoxEdit)(f, "cbTables").Text, Find(Of ComboBoxEdit)(f, "cbColumns").Text})
+                      ' Each type gets its own lengths (the list held "time" twice).
+                      Dim types = Find(Of ComboBoxEdit)(f, "cb00DataTypes")
+                      types.SelectedIndex = types.Properties.Items.IndexOf("varchar")
+                      Assert.Equal({"", "MAX", "6"}, Find(Of ComboBoxEdit)(f, "cb01Limits").Properties.Items.Cast(Of String))
+                      types.SelectedIndex = types.Properties.Items.IndexOf("tinyint")
+                      Assert.Equal({"", "1"}, Find(Of ComboBoxEdit)(f, "cb01Limits").Properties.Items.Cast(Of String))
                       Find(Of TextEdit)(f, "txt01Description").Text = "Order"
                       Find(Of SimpleButton)(f, "btnOK").PerformClick()
                   End Sub)

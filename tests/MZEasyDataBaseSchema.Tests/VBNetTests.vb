@@ -58,7 +58,8 @@ Public Class VBNetTests
         For i As Integer = 0 To 9 Step 5
             Assert.Contains("INSERT INTO [Products]", code(i))
             Assert.Contains("Dim columns As String = ""Name, Price""", code(i))
-            Assert.Contains("[Products] = @Products", code(i + 1))
+            Assert.Contains("[Name] = @Name", code(i + 1))
+            Assert.Contains("[Price] = @Price", code(i + 1))
             Assert.Contains("Update Products Set", code(i + 1))
             Assert.Contains("DELETE FROM [Products] WHERE [ID] = @ID", code(i + 2))
             Assert.Contains("SELECT COUNT(*) FROM [Products] WHERE [Name] = @value", code(i + 3))
