@@ -11,7 +11,10 @@ Partial Public Class frmMain
 
     Private Sub NewProjectClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiNewProject.ItemClick
         Dim frm As New frmNewProject
-        frm.ShowDialog()
+        If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            tlScheme.Nodes.Clear()
+            bbiProjectPath.Caption = CompilerText.str4755 & SchemeTreeHelper.Project.SaveTo
+        End If
     End Sub
 
     Private Sub OpenProjectClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiOpen.ItemClick

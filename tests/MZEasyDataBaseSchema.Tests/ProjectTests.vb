@@ -20,17 +20,22 @@ Public Class ProjectTests
 
     <Fact>
     Public Sub NewProjectMakesTheFolderAndTheFileAndShowsTheTitle()
+        OpenShop()
         OnDialogs(Sub(f)
                       Find(Of TextEdit)(f, "txtPath").Text = m_Folder
-                      Find(Of TextEdit)(f, "txtTitle").Text = "Shop"
-                      Find(Of TextEdit)(f, "txtDataBaseName").Text = "ShopDb"
+                      Find(Of TextEdit)(f, "txtTitle").Text = "Store"
+                      Find(Of TextEdit)(f, "txtDataBaseName").Text = "StoreDb"
                       Find(Of SimpleButton)(f, "btnSave").PerformClick()
                   End Sub)
         m_Main.bbiNewProject.PerformClick()
-        Assert.Equal(Path.Combine(m_Folder, "Shop", "Shop.mzdb"), SchemeTreeHelper.Project.SaveTo)
-        Assert.True(File.Exists(SchemeTreeHelper.Project.SaveTo))
+        Dim file As String = Path.Combine(m_Folder, "Store", "Store.mzdb")
+        Assert.Equal(file, SchemeTreeHelper.Project.SaveTo)
+        Assert.Equal(CompilerText.str4755 & file, m_Main.bbiProjectPath.Caption)
+        Assert.Equal(0, m_Main.tlScheme.Nodes.Count)
         Tick(m_Main)
-        Assert.Equal("MEDBS Shop", m_Main.Text)
+        Assert.Equal("MEDBS Store", m_Main.Text)
+        m_Main.bbiSaveProject.PerformClick()
+        Assert.DoesNotContain("Customers", IO.File.ReadAllText(file))
     End Sub
 
     <Fact>
@@ -95,6 +100,7 @@ Public Class ProjectTests
         OnDialogs(ChooseFile(copy))
         m_Main.bbiSaveAsPup.PerformClick()
         Assert.Equal(copy, SchemeTreeHelper.Project.SaveTo)
+        Assert.Equal(CompilerText.str4755 & copy, m_Main.bbiProjectPath.Caption)
         Assert.Contains("<table>|Customers|People who buy|", File.ReadAllText(copy))
     End Sub
 

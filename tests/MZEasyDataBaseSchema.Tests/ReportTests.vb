@@ -32,11 +32,13 @@ Public Class ReportTests
         Return main
     End Function
 
-    ''' <summary>The preview window of this heading: its text lines, then one line per row.</summary>
+    ''' <summary>The preview window of this heading: its text lines, the column headers, then one line per row.</summary>
     Private Function Preview(heading As String) As List(Of String)
         Using f As Form = Application.OpenForms.Cast(Of Form).Last(Function(o) o.Text = heading)
             Dim lines = f.Controls.OfType(Of Label).Select(Function(l) l.Text).ToList()
-            For Each row As DataGridViewRow In f.Controls.OfType(Of DataGridView).Single().Rows
+            Dim grid As DataGridView = f.Controls.OfType(Of DataGridView).Single()
+            lines.Add(String.Join("|", grid.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText)))
+            For Each row As DataGridViewRow In grid.Rows
                 lines.Add(String.Join("|", row.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value)))
             Next
             Return lines
@@ -64,8 +66,10 @@ Public Class ReportTests
         main.bbiReportAll.PerformClick()
         Dim lines = Preview("ShopTables")
         Assert.Contains(lines, Function(l) l.Contains("Project: Shop"))
-        Assert.Equal(6, lines.Where(Function(l) l.Contains("|")).Count())
+        Assert.Equal(7, lines.Where(Function(l) l.Contains("|")).Count())
         Assert.All(m_Names, Sub(name) Assert.Contains(lines, Function(l) l.Contains("|" & name & "|")))
+        Assert.Equal("Id|Table|Table Description|Name|Primary Key|Data Type|Length|Nullable|Description|Related Column", lines.First(Function(l) l.Contains("|")))
+        Assert.Contains("1|Orders|What was bought|CustomerRef|False|int|4|False|Who ordered|Customers.CustomerId", lines)
     End Sub
 
     <Fact>
@@ -75,7 +79,8 @@ Public Class ReportTests
         main.bbiReportSelected.PerformClick()
         Dim lines = Preview("Customers")
         Assert.Contains(lines, Function(l) l.Contains("Table: Customers") AndAlso l.Contains("Description: People who buy"))
-        Assert.Equal(m_Names.Take(3), lines.Where(Function(l) l.Contains("|")).Select(Function(l) l.Split("|"c)(1)))
+        Assert.Equal("Id|Name|Primary Key|Data Type|Length|Nullable|Description|Related Column", lines.First(Function(l) l.Contains("|")))
+        Assert.Equal(m_Names.Take(3), lines.Where(Function(l) l.Contains("|")).Skip(1).Select(Function(l) l.Split("|"c)(1)))
     End Sub
 
     <Fact>
@@ -87,6 +92,8 @@ Public Class ReportTests
         Assert.Contains("ShopTables", text)
         Assert.Contains("Project: Shop", text)
         Assert.All(m_Names, Sub(name) Assert.Contains(name, text))
+        Assert.Matches("(?m)^Id +Table +Table +Name +Primary Key +Data Type +Length +Nullable +Description +Related", text)
+        Assert.Matches("(?m)^1 +Customers +People who +FullName +False +nvarchar +50 +False +Customer", text)
     End Sub
 
     <Fact>
