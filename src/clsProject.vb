@@ -87,7 +87,7 @@ Public Class clsProject
             Project.SchemeTreeHelper.AddSchemeNode(m_Tables(i).Name, m_Tables(i).Description, m_Tables(i).IdentityColumn)
             frmMain.tlScheme.FocusedNode = frmMain.tlScheme.Nodes.LastNode
             frmMain.beiProgressAction.Caption = "نصب ساختار فایل برنامه..."
-            frmMain.beiProgressAction.EditValue = (i / (m_Tables.Count - 1)) * 100
+            frmMain.beiProgressAction.EditValue = (i / Math.Max(m_Tables.Count - 1, 1)) * 100
             For c As Int32 = 0 To m_Tables(i).Columns.Count - 1
                 Dim s As _Column = m_Tables(i).Columns(c)
                 Application.DoEvents()

@@ -72,13 +72,13 @@ Public Class frmCreateSQLScript
                     If SchemeTreeHelper.Project.Tables(t).HasPrimeryKey Then
                         sb.AppendLine(String.Format("CONSTRAINT [{0}_PK] PRIMARY KEY CLUSTERED", tb.Name))
                         sb.AppendLine("(")
-                        ' Only the first column flagged PrimeryKey goes into the key; later
-                        ' flagged columns are skipped.
+                        ' Every column flagged PrimeryKey goes into the key, in column order.
+                        Dim k = 0
                         For y = 0 To tb.Columns.Count - 1
                             Dim p = tb.Columns(y)
                             If p.PrimeryKey Then
-                                sb.AppendLine(String.Format("[{0}] ASC", p.Name))
-                                Exit For
+                                sb.AppendLine(String.Format("{0}[{1}] ASC", IIf(k > 0, ",", ""), p.Name))
+                                k += 1
                             End If
                         Next
                         sb.AppendLine(")")

@@ -144,7 +144,7 @@ Public Class frmEditColumn
                     If frmMain.tlScheme.FocusedNode.ParentNode.GetValue(3).ToString <> "" Then
 
 
-                        If cb00DataTypes.Text.Contains("bit") Then
+                        If cb00DataTypes.Text.Contains("char") Then
 
                             ' This runs after SetValue(3) above, so FocusedNode.GetValue(3)
                             ' already holds the new name here.
@@ -171,7 +171,7 @@ Public Class frmEditColumn
                     If frmMain.tlScheme.FocusedNode.GetValue(3).ToString <> "" Then
 
 
-                        If cb00DataTypes.Text.Contains("bit") Then
+                        If cb00DataTypes.Text.Contains("char") Then
 
                             If frmMain.tlScheme.FocusedNode.GetValue(3) <> txt00Name.Text Then
 

@@ -179,12 +179,12 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' InsertAt is the focused node's index among its siblings, so the new table takes that
-    ''' position.
+    ''' InsertAt is the focused table's index (its table's when a column has focus), so the new
+    ''' table takes that position.
     ''' </summary>
     Private Sub InsertTableAboveFocused(sender As Object, e As ItemClickEventArgs) Handles bbiInsertTable.ItemClick
         Dim NewTable As New frmNewTable
-        NewTable.InsertAt = tlScheme.GetNodeIndex(tlScheme.FocusedNode)
+        NewTable.InsertAt = tlScheme.GetNodeIndex(If(tlScheme.FocusedNode.ParentNode, tlScheme.FocusedNode))
         NewTable.ShowDialog()
     End Sub
 
@@ -319,14 +319,14 @@ Partial Public Class frmMain
             Try
                 If tlScheme.FocusedNode.Level = 1 Then
                     If MsgBox("هل أنت واثق جداً أنك تود حذف العمود الحالي ؟", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "تأكيد") = MsgBoxResult.Yes Then
+                        Dim table = tlScheme.FocusedNode.ParentNode
                         tlScheme.DeleteSelectedNodes()
                         'Refresh indexes
-                        For Each masterNode As Global.DevExpress.XtraTreeList.Nodes.TreeListNode In tlScheme.FocusedNode.ParentNode.Nodes
+                        For Each masterNode As Global.DevExpress.XtraTreeList.Nodes.TreeListNode In table.Nodes
                             ' Column 0 of a column node holds its position. Rewriting it from
                             ' GetNodeIndex keeps positions 0-based and gap-free. For example,
                             ' deleting position 1 from 0,1,2,3 renumbers the rest 0,1,2. The
-                            ' siblings are reached through whichever node has focus after the
-                            ' deletion.
+                            ' siblings are reached through the table of the focused column.
                             masterNode.SetValue(0, tlScheme.GetNodeIndex(masterNode))
                         Next
                     End If

@@ -120,7 +120,7 @@ Partial Public Class frmMain
         For i As Integer = 0 To tlScheme.Nodes.Count - 1
             ' Progress is the node index over the last index, so with 5 tables the third one gives
             ' 2 / 4 * 100 = 50 and the last gives 100.
-            beiProgressAction.EditValue = (i / (tlScheme.Nodes.Count - 1)) * 100
+            beiProgressAction.EditValue = (i / Math.Max(tlScheme.Nodes.Count - 1, 1)) * 100
             ' Lets the progress bar repaint between tables; other queued UI events can also run
             ' here.
             Application.DoEvents()
@@ -219,7 +219,7 @@ Partial Public Class frmMain
                 ' This loop fills the same table as the Report All preview, so both outputs list
                 ' the same rows.
                 For i As Integer = 0 To tlScheme.Nodes.Count - 1
-                    beiProgressAction.EditValue = (i / (tlScheme.Nodes.Count - 1)) * 100
+                    beiProgressAction.EditValue = (i / Math.Max(tlScheme.Nodes.Count - 1, 1)) * 100
                     Application.DoEvents()
                     tlScheme.FocusedNode = tlScheme.Nodes(i)
                     rpt.RequestParameters = False

@@ -19,8 +19,8 @@ Public Class frmNewTable
 
     Private Sub OK_Button_Click(sender As System.Object, e As System.EventArgs) Handles btnOK.Click
 
-        ' Compares the untrimmed text, so names differing only by surrounding spaces pass this
-        ' check.
+        ' The name is trimmed first, so names differing only by surrounding spaces are duplicates.
+        txtTableName.Text = txtTableName.Text.Trim
         For i As Integer = 0 To SchemeTreeHelper.Project.Tables.Count - 1
             If txtTableName.Text = SchemeTreeHelper.Project.Tables(i).Name Then
                 XtraMessageBox.Show("There is already a table with the name specified", "Table name error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

@@ -198,13 +198,13 @@ Partial Public Class frmVBNet
 
         Dim controlTable As _Table = SchemeTreeHelper.Project.Tables(tableID)
 
-        ' Branch order decides the template. "UInteger" contains "Integer", so UInteger columns
-        ' take one of the integer branches and never reach the Single/Double group.
-        If controlTable.Columns(l).DataType.Contains("Integer") And controlTable.Columns(l).RelatedColumn.Trim = "" And controlTable.Columns(l).AllowNullValues = True Then
+        ' Branch order decides the template. The integer branches take types that start with
+        ' "Integer", so UInteger columns reach the Single/Double group.
+        If controlTable.Columns(l).DataType.StartsWith("Integer") And controlTable.Columns(l).RelatedColumn.Trim = "" And controlTable.Columns(l).AllowNullValues = True Then
             returnItem.AppendLine(String.Format(ProjectTemplates.CheckForIntegerValues, objectColumn, tableObject, controlTable.Columns(l).Description))
-        ElseIf controlTable.Columns(l).DataType.Contains("Integer") And controlTable.Columns(l).RelatedColumn.Trim = "" And controlTable.Columns(l).AllowNullValues = False Then
+        ElseIf controlTable.Columns(l).DataType.StartsWith("Integer") And controlTable.Columns(l).RelatedColumn.Trim = "" And controlTable.Columns(l).AllowNullValues = False Then
             returnItem.AppendLine(String.Format(ProjectTemplates.CheckForNotNullIntegerValues, objectColumn, tableObject, controlTable.Columns(l).Description))
-        ElseIf controlTable.Columns(l).DataType.Contains("Integer") And controlTable.Columns(l).RelatedColumn.Trim <> "" Then
+        ElseIf controlTable.Columns(l).DataType.StartsWith("Integer") And controlTable.Columns(l).RelatedColumn.Trim <> "" Then
             returnItem.AppendLine(String.Format(ProjectTemplates.RelatedColumn, objectColumn, tableObject, controlTable.Columns(l).Description))
         ElseIf (controlTable.Columns(l).DataType.Contains("Single") Or controlTable.Columns(l).DataType.Contains("Double") Or controlTable.Columns(l).DataType.Contains("Decimal") Or controlTable.Columns(l).DataType.Contains("UInteger") Or controlTable.Columns(l).DataType.Contains("Long") Or controlTable.Columns(l).DataType.Contains("ULong")) And controlTable.Columns(l).AllowNullValues = True Then
             returnItem.AppendLine(String.Format(ProjectTemplates.CheckForDoubleValues, objectColumn, tableObject, controlTable.Columns(l).Description))

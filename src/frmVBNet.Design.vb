@@ -272,7 +272,7 @@ Partial Public Class frmVBNet
                 ' Both of their forms therefore start with entry 25922, whatever cell 3 holds.
                 If tlColumns.Nodes(id).GetValue(2) = StringTable.vudlyhLhbO(13598) Then
                     myCaes.AppendLine(StringTable.vudlyhLhbO(25922) & tlColumns.Nodes(id).GetValue(0) & StringTable.vudlyhLhbO(25534))
-                    myCaes.AppendLine(StringTable.vudlyhLhbO(24968) & tlColumns.Nodes(id).GetValue(0) & StringTable.vudlyhLhbO(26090))
+                    myCaes.AppendLine(StringTable.vudlyhLhbO(24968) & tlColumns.Nodes(id).GetValue(4) & StringTable.vudlyhLhbO(26090))
                     myCaes.AppendLine(StringTable.vudlyhLhbO(25174))
                     myCaes.AppendLine(StringTable.vudlyhLhbO(24084))
                 Else

@@ -39,7 +39,7 @@ Namespace Global.Project
    frmMain.tlScheme.Nodes.Add(New Object() {nodeName, False, remark, "", "", "", False, tag, ""})
    frmMain.tlScheme.Nodes.LastNode.SelectImageIndex = 0
    frmMain.tlScheme.SetNodeIndex(frmMain.tlScheme.Nodes.LastNode, CInt(position))
-   frmMain.tlScheme.FocusedNode = frmMain.tlScheme.Nodes(CInt(position + 1L))
+   frmMain.tlScheme.FocusedNode = frmMain.tlScheme.Nodes(CInt(position))
   End Sub
 
   Public Sub AddChildNode(ByVal primaryKey As Boolean, ByVal fieldName As String, ByVal fieldType As String, ByVal fieldSize As String, ByVal defaultValue As String, ByVal nullable As Boolean, ByVal tag As String, ByVal remark As String)
@@ -90,7 +90,7 @@ Namespace Global.Project
      Application.DoEvents()
      ' Progress runs from 0 on the first file to 100 on the last, e.g. with 5 files index 4 gives
      ' 4 / 4 * 100 = 100.
-     frmMain.beiProgressAction.EditValue = CDbl(index) / CDbl(files.Count - 1) * 100R
+     frmMain.beiProgressAction.EditValue = CDbl(index) / CDbl(Math.Max(files.Count - 1, 1)) * 100R
      Dim content As String = FileSystem.ReadAllText(files(index))
      If content.Contains(Resources.StringTable.GetString(29146)) Or content.Contains(Resources.StringTable.GetString(29230)) Or content.Contains(Resources.StringTable.GetString(29326)) Then
       Dim fileName As String = FileSystem.GetFileInfo(files(index)).Name

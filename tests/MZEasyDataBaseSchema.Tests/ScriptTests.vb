@@ -24,7 +24,7 @@ Public Class ScriptTests
         Dim file As String = Path.Combine(m_Folder, "Shop.mzdb")
         IO.File.WriteAllText(file, String.Join(vbCrLf, "ProjectTitle = Shop", "DataBaseName = ShopDb", "Description = ", "SolutionPath = ",
             "<table>|Customers|People who buy|ID|", "<column>|0|True|1|ID|int||False|Customer number|", "<column>|1|False||Name|nvarchar|50|False||", "<column>|2|False||Email|nvarchar|100|True||",
-            "<table>|Orders|What was bought|OrderID|", "<column>|0|True|100|OrderID|int||False|Order number|", "<column>|1|False||CustomerID|int||False||", "<column>|2|False||Total|decimal|18,2|True|Sum to pay|"))
+            "<table>|Orders|What was bought|OrderID|", "<column>|0|True|100|OrderID|int||False|Order number|", "<column>|1|True||CustomerID|int||False||", "<column>|2|False||Total|decimal|18,2|True|Sum to pay|"))
         m_Main = NewMainForm()
         SchemeTreeHelper.Project = New MZEasyDataBaseSchema.clsProject(file)
     End Sub
@@ -103,7 +103,7 @@ Public Class ScriptTests
         Dim seen = Use(m_Main.bbiCreateSql, "FastColoredTextBox1", "btnMakeCode")
         Assert.Equal("Customers,Orders", seen.Listed)
         Assert.Contains("CREATE TABLE [Orders] (" & vbLf & vbTab & "[OrderID] [int] IDENTITY(100,1) NOT NULL ," & vbLf & vbTab & "[CustomerID] [int]  NOT NULL ," & vbLf & vbTab & "[Total] [decimal] (18,2) NULL ," & vbLf &
-                        "CONSTRAINT [Orders_PK] PRIMARY KEY CLUSTERED" & vbLf & "(" & vbLf & "[OrderID] ASC" & vbLf & ")" & vbLf & ")ON [PRIMARY]", seen.Orders.Replace(vbCr, ""))
+                        "CONSTRAINT [Orders_PK] PRIMARY KEY CLUSTERED" & vbLf & "(" & vbLf & "[OrderID] ASC" & vbLf & ",[CustomerID] ASC" & vbLf & ")" & vbLf & ")ON [PRIMARY]", seen.Orders.Replace(vbCr, ""))
         Assert.Contains("N'Sum to pay', N'SCHEMA', N'dbo', 'TABLE', N'Orders', N'COLUMN', N'Total'", seen.Orders)
         Assert.DoesNotContain("Customers", seen.Orders)
         Assert.Contains("[Name] [nvarchar] (50) NOT NULL ,", seen.Both)

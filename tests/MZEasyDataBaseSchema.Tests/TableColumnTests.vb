@@ -82,13 +82,14 @@ Public Class TableColumnTests
     <Fact>
     Public Sub InsertTableTakesTheFocusedTablesPlace()
         AddTable("Customers")
-        AddTable("Orders")
+        m_Main.tlScheme.FocusedNode = AddTable("Orders", "Id").Nodes(0)
         OnDialogs(Sub(f)
                       Find(Of TextEdit)(f, "txtDescription").Text = "Things sold"
                       NewTable("Items", closeAfter:=True)(f)
                   End Sub)
         m_Main.bbiInsertTable.PerformClick()
         Assert.Equal("Customers,Items,Orders", Names(m_Main.tlScheme.Nodes, 0))
+        Assert.Same(m_Main.tlScheme.Nodes(1), m_Main.tlScheme.FocusedNode)
         Assert.Equal({"Things sold", ""}, {m_Main.tlScheme.Nodes(1).GetValue(7), m_Main.tlScheme.Nodes(1).GetValue(8)})
     End Sub
 
@@ -166,6 +167,7 @@ Public Class TableColumnTests
         OnDialogs(NewColumn("Order Ref", 2, False, related:="Orders.Id"))
         m_Main.bbiNewColumnPup.PerformClick()
         m_Main.tlScheme.FocusedNode = customers.Nodes(0)
+        customers.SetValue(3, "Ref")
         OnDialogs(Sub(f)
                       Assert.Equal({"Orders", "Id"}, {Find(Of ComboBoxEdit)(f, "cbTables").Text, Find(Of ComboBoxEdit)(f, "cbColumns").Text})
                       ' Each type gets its own lengths (the list held "time" twice).
@@ -174,11 +176,15 @@ Public Class TableColumnTests
                       Assert.Equal({"", "MAX", "6"}, Find(Of ComboBoxEdit)(f, "cb01Limits").Properties.Items.Cast(Of String))
                       types.SelectedIndex = types.Properties.Items.IndexOf("tinyint")
                       Assert.Equal({"", "1"}, Find(Of ComboBoxEdit)(f, "cb01Limits").Properties.Items.Cast(Of String))
+                      ' A character column becomes the table's name field once the user says yes.
+                      types.SelectedIndex = types.Properties.Items.IndexOf("nvarchar")
+                      Find(Of CheckEdit)(f, "CheckEdit1").Checked = True
                       Find(Of TextEdit)(f, "txt01Description").Text = "Order"
                       Find(Of SimpleButton)(f, "btnOK").PerformClick()
-                  End Sub)
+                  End Sub, Answer(DialogResult.Yes))
         m_Main.bbiEditColumn.PerformClick()
         Assert.Equal({"Order", "Orders.Id"}, {customers.Nodes(0).GetValue(7), customers.Nodes(0).GetValue(8)})
+        Assert.Equal(customers.Nodes(0).GetValue(3), customers.GetValue(3))
         m_Main.txtColumnName.Text = "OrderId"
         m_Main.txtColumnDescription.Text = "The order"
         m_Main.chkNullable.Checked = True

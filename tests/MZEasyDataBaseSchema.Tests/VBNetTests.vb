@@ -53,8 +53,15 @@ Public Class VBNetTests
                              code.Add(w.fctbTransactions.Text)
                          Next
                      Next
+                     w.CheckEdit1.Checked = False
+                     w.RadioGroup2.SelectedIndex = 0
+                     For Each n As Integer In {0, 1, 2}
+                         w.tlColumns.Nodes(n).SetValue(1, {"float", "real", "smallmoney"}(n))
+                     Next
+                     w.btnMakeCode.PerformClick()
+                     code.Add(w.fctbTransactions.Text)
                  End Sub)
-        Assert.Equal(10, code.Count)
+        Assert.Equal(11, code.Count)
         For i As Integer = 0 To 9 Step 5
             Assert.Contains("INSERT INTO [Products]", code(i))
             Assert.Contains("Dim columns As String = ""Name, Price""", code(i))
@@ -68,6 +75,7 @@ Public Class VBNetTests
         ' Without the check every column is a parameter; with it only the ticked ones.
         Assert.Contains("AddProducts(ID As Int32, Name As String, Price As Decimal)", code(0))
         Assert.Contains("AddProducts(Name As String, Price As Decimal)", code(5))
+        Assert.Contains("AddProducts(ID As Double, Name As Single, Price As Decimal)", code(10))
     End Sub
 
     <Fact>
