@@ -5,9 +5,5 @@ Namespace Global.Resources
         Public Shared Function GetString(id As Integer) As String
             Return String.Empty
         End Function
-
-        Public Shared Function vudlyhLhbO(id As Integer) As String
-            Return GetString(id)
-        End Function
     End Class
 End Namespace
