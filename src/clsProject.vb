@@ -126,7 +126,7 @@ Public Class clsProject
 
         Dim sf As New SaveFileDialog
         With sf
-            .Filter = "DataBase Schema (*.mzdb)|*.mzdb"
+            .Filter = ProjectFileText.ProjectFileFilter
             .Title = "نام فایل را برای ذخیره سازی ساختار پایگاه داده وارد کنید"
             If .ShowDialog = Windows.Forms.DialogResult.OK Then
                 WriteAllText(.FileName, strContent, False)

@@ -27,8 +27,8 @@ Public Class frmDropSQL
         If FastColoredTextBox1.Text.Trim() = "" Then
             ' Clipboard.SetText throws on an empty string, so blank or whitespace-only text gets a
             ' warning instead.
-            XtraMessageBox.Show(DevExpressMZLocalizer.Language.Message5,
-            DevExpressMZLocalizer.Language.Message3, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            XtraMessageBox.Show(DevExpressMZLocalizer.Language.NoCodeToCopy,
+            DevExpressMZLocalizer.Language.CopyToClipboardCaption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
             Clipboard.SetText(FastColoredTextBox1.Text)
         End If

@@ -102,7 +102,7 @@ Partial Public Class frmMain
         End If
         ' The caption holds the fixed prefix followed by the project file path. Stripping the
         ' prefix leaves that path, and its folder, not the file, is opened.
-        Dim mvrPath As String = bbiProjectPath.Caption.Replace("   ||  Project  >> ", "")
+        Dim mvrPath As String = bbiProjectPath.Caption.Replace(ProjectFileText.ProjectPathPrefix, "")
         mvrPath = FileIO.FileSystem.GetFileInfo(mvrPath).DirectoryName
         Process.Start(mvrPath)
     End Sub

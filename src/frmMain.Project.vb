@@ -13,7 +13,7 @@ Partial Public Class frmMain
         Dim frm As New frmNewProject
         If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
             tlScheme.Nodes.Clear()
-            bbiProjectPath.Caption = CompilerText.str4755 & SchemeTreeHelper.Project.SaveTo
+            bbiProjectPath.Caption = ProjectFileText.ProjectPathPrefix & SchemeTreeHelper.Project.SaveTo
         End If
     End Sub
 
@@ -25,28 +25,28 @@ Partial Public Class frmMain
         '---------- Ask for save project ----------
         If SchemeTreeHelper.Project.CheckProjectState = True Then
         Else
-            oD = DevExpress.XtraEditors.XtraMessageBox.Show(CompilerText.str4752, CompilerText.str4753, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+            oD = DevExpress.XtraEditors.XtraMessageBox.Show(ProjectFileText.SaveChangesQuestion, ProjectFileText.SaveProjectTitle, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
         End If
         '---------- Ask for save project ----------
         If oD = System.Windows.Forms.DialogResult.Yes Then
             SchemeTreeHelper.Project.SaveProject()
             With Re
-                .Filter = CompilerText.str4754
+                .Filter = ProjectFileText.ProjectFileFilter
                 .Multiselect = False
                 If .ShowDialog = Windows.Forms.DialogResult.OK Then
                     ' The project is replaced only when the file dialog returns OK, so a cancelled
                     ' dialog keeps the previous project.
                     SchemeTreeHelper.Project = New clsProject(.FileName)
-                    bbiProjectPath.Caption = CompilerText.str4755 & SchemeTreeHelper.Project.SaveTo
+                    bbiProjectPath.Caption = ProjectFileText.ProjectPathPrefix & SchemeTreeHelper.Project.SaveTo
                 End If
             End With
         ElseIf oD = System.Windows.Forms.DialogResult.No Then
             With Re
-                .Filter = CompilerText.str4754
+                .Filter = ProjectFileText.ProjectFileFilter
                 .Multiselect = False
                 If .ShowDialog = Windows.Forms.DialogResult.OK Then
                     SchemeTreeHelper.Project = New clsProject(.FileName)
-                    bbiProjectPath.Caption = CompilerText.str4755 & SchemeTreeHelper.Project.SaveTo
+                    bbiProjectPath.Caption = ProjectFileText.ProjectPathPrefix & SchemeTreeHelper.Project.SaveTo
                 End If
             End With
         Else

@@ -47,7 +47,7 @@ Partial Public Class frmMain
             ' Index 0 is the executable path, so the first real argument is taken as the project
             ' path.
             SchemeTreeHelper.Project = New clsProject(Environment.GetCommandLineArgs(1))
-            bbiProjectPath.Caption = CompilerText.str4755 + SchemeTreeHelper.Project.SaveTo
+            bbiProjectPath.Caption = ProjectFileText.ProjectPathPrefix + SchemeTreeHelper.Project.SaveTo
         End If
 
         ' Clearing first lets this run again without Columns.Add throwing on a duplicate column

@@ -251,7 +251,7 @@ Partial Public Class frmMain
 
     Private Sub OnSaveProjectAsClick(sender As Object, e As ItemClickEventArgs) Handles bbiSaveAsPup.ItemClick
         SchemeTreeHelper.Project.SaveProjectAs()
-        If SchemeTreeHelper.Project.SaveTo <> "" Then bbiProjectPath.Caption = CompilerText.str4755 & SchemeTreeHelper.Project.SaveTo
+        If SchemeTreeHelper.Project.SaveTo <> "" Then bbiProjectPath.Caption = ProjectFileText.ProjectPathPrefix & SchemeTreeHelper.Project.SaveTo
     End Sub
 
     Private Sub OnSaveProjectClick(sender As Object, e As ItemClickEventArgs) Handles bbiSavePup.ItemClick

@@ -30,7 +30,7 @@ Public Class ProjectTests
         m_Main.bbiNewProject.PerformClick()
         Dim file As String = Path.Combine(m_Folder, "Store", "Store.mzdb")
         Assert.Equal(file, SchemeTreeHelper.Project.SaveTo)
-        Assert.Equal(CompilerText.str4755 & file, m_Main.bbiProjectPath.Caption)
+        Assert.Equal(ProjectFileText.ProjectPathPrefix & file, m_Main.bbiProjectPath.Caption)
         Assert.Equal(0, m_Main.tlScheme.Nodes.Count)
         Tick(m_Main)
         Assert.Equal("MEDBS Store", m_Main.Text)
@@ -66,7 +66,7 @@ Public Class ProjectTests
         Assert.Equal(file, SchemeTreeHelper.Project.SaveTo)
         Assert.Equal("Customers", m_Main.tlScheme.Nodes(0).GetValue(0))
         Assert.Equal("Id", m_Main.tlScheme.Nodes(0).Nodes(0).GetValue(3))
-        Assert.Equal(CompilerText.str4755 & file, m_Main.bbiProjectPath.Caption)
+        Assert.Equal(ProjectFileText.ProjectPathPrefix & file, m_Main.bbiProjectPath.Caption)
     End Sub
 
     <Fact>
@@ -100,7 +100,7 @@ Public Class ProjectTests
         OnDialogs(ChooseFile(copy))
         m_Main.bbiSaveAsPup.PerformClick()
         Assert.Equal(copy, SchemeTreeHelper.Project.SaveTo)
-        Assert.Equal(CompilerText.str4755 & copy, m_Main.bbiProjectPath.Caption)
+        Assert.Equal(ProjectFileText.ProjectPathPrefix & copy, m_Main.bbiProjectPath.Caption)
         Assert.Contains("<table>|Customers|People who buy|", File.ReadAllText(copy))
     End Sub
 
