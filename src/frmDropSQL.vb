@@ -1,4 +1,3 @@
-Imports DevExpress.XtraBars.Localization
 Imports DevExpress.XtraEditors
 Imports System.Text
 Imports Project
@@ -23,7 +22,6 @@ Public Class frmDropSQL
     End Sub
 
     Private Sub btnCopy_Click(sender As System.Object, e As System.EventArgs) Handles btnCopy.Click
-        ' POINT: Copy
         If FastColoredTextBox1.Text.Trim() = "" Then
             ' Clipboard.SetText throws on an empty string, so blank or whitespace-only text gets a
             ' warning instead.
@@ -74,7 +72,6 @@ Public Class frmDropSQL
 
     Private Sub frmDropSQL_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
-        ' POINT: Load TableList 
         For i As Integer = 0 To frmMain.tlScheme.Nodes.Count - 1
             CheckedListBoxControl1.Items.Add(frmMain.tlScheme.Nodes(i).GetValue(0), False)
         Next

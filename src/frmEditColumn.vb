@@ -44,10 +44,9 @@ Public Class frmEditColumn
             chkNull.Checked = .GetValue(6)
             If .GetValue(8) <> "" Then
 
-                Dim relozin As String = .GetValue(8).ToString
                 ' The stored relation must contain a dot, or arr(1) is out of range; with more
                 ' than one dot only the first two parts are used.
-                Dim arr = relozin.Split(".")
+                Dim arr = .GetValue(8).ToString.Split(".")
 
                 cbTables.Text = arr(0)
                 cbColumns.Text = arr(1)

@@ -7,19 +7,18 @@ Public Class frmEditTable
     Private Sub OkButton_Click(sender As Object, e As EventArgs) Handles OkButton.Click
         ' The focused node is either a table (level 0) or one of its columns; edits always go to
         ' the table node, so a column selection writes to its parent.
-        Dim nodeOkeyVal As DevExpress.XtraTreeList.Nodes.TreeListNode = frmMain.tlScheme.FocusedNode
-        If nodeOkeyVal.Level = 0 Then
+        Dim focusedNode As DevExpress.XtraTreeList.Nodes.TreeListNode = frmMain.tlScheme.FocusedNode
+        If focusedNode.Level = 0 Then
             ' Cells 0, 7 and 2 hold name, description and ordering column; they must match the
             ' cells read in Load.
-            nodeOkeyVal.SetValue(0, txtTableName.Text)
-            nodeOkeyVal.SetValue(7, txtDesc.Text)
-            nodeOkeyVal.SetValue(2, cbColumns.Text)
+            focusedNode.SetValue(0, txtTableName.Text)
+            focusedNode.SetValue(7, txtDesc.Text)
+            focusedNode.SetValue(2, cbColumns.Text)
         Else
-            nodeOkeyVal.ParentNode.SetValue(0, txtTableName.Text)
-            nodeOkeyVal.ParentNode.SetValue(7, txtDesc.Text)
-            nodeOkeyVal.ParentNode.SetValue(2, cbColumns.Text)
+            focusedNode.ParentNode.SetValue(0, txtTableName.Text)
+            focusedNode.ParentNode.SetValue(7, txtDesc.Text)
+            focusedNode.ParentNode.SetValue(2, cbColumns.Text)
         End If
-        nodeOkeyVal = Nothing
         Me.Close()
     End Sub
 
@@ -34,10 +33,9 @@ Public Class frmEditTable
                     cbColumns.Properties.Items.Add(itemX.GetValue(3).ToString)
                 End If
             Next
-            Dim ordX As Object = frmMain.tlScheme.FocusedNode.GetValue(2)
             ' The stored ordering value is set as plain text, so it shows even when it is not in
             ' the list.
-            cbColumns.Text = ordX
+            cbColumns.Text = frmMain.tlScheme.FocusedNode.GetValue(2)
         Else
             txtTableName.Text = frmMain.tlScheme.FocusedNode.ParentNode.GetValue(0)
             txtDesc.Text = frmMain.tlScheme.FocusedNode.ParentNode.GetValue(7)
@@ -46,8 +44,7 @@ Public Class frmEditTable
                     cbColumns.Properties.Items.Add(itemX.GetValue(3).ToString)
                 End If
             Next
-            Dim ordX As Object = frmMain.tlScheme.FocusedNode.ParentNode.GetValue(2)
-            cbColumns.Text = ordX
+            cbColumns.Text = frmMain.tlScheme.FocusedNode.ParentNode.GetValue(2)
         End If
     End Sub
 End Class

@@ -63,7 +63,7 @@ Partial Public Class frmMain
 
 #Region "Buttons & others"
 
-    Private Sub CreateNewProject(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiClose.ItemClick
+    Private Sub CloseProject(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiClose.ItemClick
         Dim mvrResult As DialogResult
 
         If XtraMessageBox.Show(" Are you sure you want to exit the application ? ", "Jordan Reyes - Easy DataBase Scheme", MessageBoxButtons.YesNo, MessageBoxIcon.Question) _
@@ -140,7 +140,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub SaveSchema(sender As Object, e As EventArgs) Handles btnPaste.Click
+    Private Sub PasteColumns(sender As Object, e As EventArgs) Handles btnPaste.Click
 
 
         Try
@@ -148,12 +148,10 @@ Partial Public Class frmMain
             ' If _columns is Nothing, the exception is swallowed and nothing is pasted.
             If _columns.Count > 0 Then
                 For Each n As _Column In _columns
-                    Dim mvrColData As _Column = n
-                    SchemeTreeHelper.AddChildNode(mvrColData.PrimeryKey, mvrColData.AutoIncrease,
-                                         mvrColData.Name, mvrColData.DataType, mvrColData.DataLength,
-                                         mvrColData.AllowNullValues, mvrColData.Description,
-                                         mvrColData.RelatedColumn)
-                    mvrColData = Nothing
+                    SchemeTreeHelper.AddChildNode(n.PrimeryKey, n.AutoIncrease,
+                                         n.Name, n.DataType, n.DataLength,
+                                         n.AllowNullValues, n.Description,
+                                         n.RelatedColumn)
                 Next
             End If
             ' Returns focus to the tree after the click.
@@ -229,7 +227,7 @@ Partial Public Class frmMain
         mf.ShowDialog()
     End Sub
 
-    Private Sub OpenHelp(sender As Object, e As EventArgs) Handles SimpleButton2.Click
+    Private Sub OpenUpdatesPage(sender As Object, e As EventArgs) Handles SimpleButton2.Click
         Process.Start("https://www.paypal.com/br/webapps/mpp/home")
     End Sub
 

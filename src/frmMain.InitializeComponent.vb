@@ -5,10 +5,10 @@ Partial Class frmMain
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub BuildMainForm()
+    Private Sub InitializeComponent()
         ' The popup menus, the look-and-feel component, the image collection and the timer are
         ' created with this container as their owner.
-        Me._components = New System.ComponentModel.Container
+        Me.components = New System.ComponentModel.Container
         ' The splash manager is created with WaitForm1 as its form type and kept only in this
         ' local variable. No other line in this method refers to it.
         Dim SplashScreenManager1 As DevExpress.XtraSplashScreen.SplashScreenManager = New DevExpress.XtraSplashScreen.SplashScreenManager(Me, GetType(Global.MZEasyDataBaseSchema.WaitForm1), True, True)
@@ -38,19 +38,19 @@ Partial Class frmMain
         Me.bbiNewProject = New DevExpress.XtraBars.BarButtonItem
         Me.bbiOpen = New DevExpress.XtraBars.BarButtonItem
         Me.bbiSaveProject = New DevExpress.XtraBars.BarButtonItem
-        Me.pupSave = New DevExpress.XtraBars.PopupMenu(Me._components)
+        Me.pupSave = New DevExpress.XtraBars.PopupMenu(Me.components)
         Me.bbiSavePup = New DevExpress.XtraBars.BarButtonItem
         Me.bbiSaveAsPup = New DevExpress.XtraBars.BarButtonItem
         Me.bbiInfo = New DevExpress.XtraBars.BarButtonItem
         Me.bbiNewTable = New DevExpress.XtraBars.BarButtonItem
-        Me.pupNewTable = New DevExpress.XtraBars.PopupMenu(Me._components)
+        Me.pupNewTable = New DevExpress.XtraBars.PopupMenu(Me.components)
         Me.bbiNewTablePup = New DevExpress.XtraBars.BarButtonItem
         Me.bbiInsertTable = New DevExpress.XtraBars.BarButtonItem
         Me.bbiEditTable = New DevExpress.XtraBars.BarButtonItem
         Me.bbiImport = New DevExpress.XtraBars.BarButtonItem
         Me.bbiDeleteTable = New DevExpress.XtraBars.BarButtonItem
         Me.bbiAddColumn = New DevExpress.XtraBars.BarButtonItem
-        Me.pupNewColumn = New DevExpress.XtraBars.PopupMenu(Me._components)
+        Me.pupNewColumn = New DevExpress.XtraBars.PopupMenu(Me.components)
         Me.bbiNewColumnPup = New DevExpress.XtraBars.BarButtonItem
         Me.bbiInsertColumnPup = New DevExpress.XtraBars.BarButtonItem
         Me.bbiEditColumn = New DevExpress.XtraBars.BarButtonItem
@@ -96,8 +96,8 @@ Partial Class frmMain
         Me.RibbonPage6 = New DevExpress.XtraBars.Ribbon.RibbonPage
         Me.RibbonPageGroup10 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
         Me.RibbonStatusBar = New DevExpress.XtraBars.Ribbon.RibbonStatusBar
-        Me.pupSQL = New DevExpress.XtraBars.PopupMenu(Me._components)
-        Me.dlfSkin = New DevExpress.LookAndFeel.DefaultLookAndFeel(Me._components)
+        Me.pupSQL = New DevExpress.XtraBars.PopupMenu(Me.components)
+        Me.dlfSkin = New DevExpress.LookAndFeel.DefaultLookAndFeel(Me.components)
         Me.btnMoveDown = New DevExpress.XtraEditors.SimpleButton
         Me.btnPaste = New DevExpress.XtraEditors.SimpleButton
         Me.btnDelete = New DevExpress.XtraEditors.SimpleButton
@@ -147,16 +147,16 @@ Partial Class frmMain
         Me.chkNull = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
         Me.TreeListBand9 = New DevExpress.XtraTreeList.Columns.TreeListBand
         Me.TreeListColumn8 = New DevExpress.XtraTreeList.Columns.TreeListColumn
-        Me.ImageCollection1 = New DevExpress.Utils.ImageCollection(Me._components)
+        Me.ImageCollection1 = New DevExpress.Utils.ImageCollection(Me.components)
         Me.Root = New DevExpress.XtraLayout.LayoutControlGroup
         Me.LayoutControlItem1 = New DevExpress.XtraLayout.LayoutControlItem
         Me.LayoutControlItem2 = New DevExpress.XtraLayout.LayoutControlItem
         Me.LayoutControlItem3 = New DevExpress.XtraLayout.LayoutControlItem
         Me.LayoutControlItem4 = New DevExpress.XtraLayout.LayoutControlItem
-        ' The timer is owned by _components. Its Enabled property is set to True further down and
+        ' The timer is owned by components. Its Enabled property is set to True further down and
         ' no Interval is set, so it ticks at the WinForms default of 100 ms once the message loop
         ' runs.
-        Me.tmrTimer = New System.Windows.Forms.Timer(Me._components)
+        Me.tmrTimer = New System.Windows.Forms.Timer(Me.components)
         ' Each BeginInit and SuspendLayout here is matched by an EndInit or ResumeLayout near the
         ' end of this method. Between the two, property changes are held back, so the order in
         ' which properties are set does not trigger a layout pass or validation. A control added

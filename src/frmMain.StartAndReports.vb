@@ -10,7 +10,7 @@ Imports Project
 Partial Public Class frmMain
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    Private Sub InitApplication(e As Object, n As EventArgs) Handles MyBase.Load
+    Private Sub InitApplication(sender As Object, e As EventArgs) Handles MyBase.Load
         'Get Skin Stored in Start Up'
         Dim StoredSkin As String = FileIO.FileSystem.ReadAllText(Application.StartupPath + gConstants.SkinFilePath).Trim
         ' The stored text "Default" maps to the configured default skin; any other text is used as
@@ -63,39 +63,38 @@ Partial Public Class frmMain
         SchemeTreeHelper.MatchedEntries.Columns.Add("Name", Type.GetType("System.String"))
         SchemeTreeHelper.MatchedEntries.Columns.Add("TableName", Type.GetType("System.String"))
     End Sub
-    Private Sub SaveSkinSelection(e As Object, n As DevExpress.XtraBars.Ribbon.GalleryItemClickEventArgs) Handles rgbiSkins.GalleryItemClick
+    Private Sub SaveSkinSelection(sender As Object, e As DevExpress.XtraBars.Ribbon.GalleryItemClickEventArgs) Handles rgbiSkins.GalleryItemClick
         ' The clicked item's caption is what InitApplication reads back as the skin name at the
         ' next start.
-        FileIO.FileSystem.WriteAllText(Application.StartupPath + gConstants.SkinFilePath, n.Item.Caption, False)
+        FileIO.FileSystem.WriteAllText(Application.StartupPath + gConstants.SkinFilePath, e.Item.Caption, False)
     End Sub
-    Private Sub OnOpenProjectClick(e As System.Object, n As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiReloadObjects.ItemClick
+    Private Sub OnReloadObjectsClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiReloadObjects.ItemClick
         ' A rescan happens only once a solution path has been set.
         If SchemeTreeHelper.Project.SolutionPath <> "" Then
             SchemeTreeHelper.ScanProjectFiles()
         End If
     End Sub
-    Private Sub OpenModuleClick(e As System.Object, n As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiHelpModule.ItemClick
+    Private Sub OpenModuleClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiHelpModule.ItemClick
         Dim frmHelp As New frmModule
         frmHelp.ShowDialog()
     End Sub
-    Private Sub OpenDataBaseSchemaClick(e As System.Object, n As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiScheme.ItemClick
+    Private Sub OpenDataBaseSchemaClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiScheme.ItemClick
         Dim frm As New frmDataBaseScheme
         frm.ShowDialog()
     End Sub
-    Private Sub OpenCreateSqlScriptClick(e As System.Object, n As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiCreateSql.ItemClick
+    Private Sub OpenCreateSqlScriptClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiCreateSql.ItemClick
         Dim frm As New frmCreateSQLScript
         frm.ShowDialog()
     End Sub
-    Private Sub OpenDropSqlClick(e As System.Object, n As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiDrop.ItemClick
+    Private Sub OpenDropSqlClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiDrop.ItemClick
         Dim frm As New frmDropSQL
         frm.ShowDialog()
     End Sub
-    Private Sub OpenDropAndCreateClick(e As System.Object, n As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiDropAndCreate.ItemClick
+    Private Sub OpenDropAndCreateClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiDropAndCreate.ItemClick
         Dim frm As New frmDropAndCreate
         frm.ShowDialog()
     End Sub
-    Private Sub bbiReportAll_ItemClick(e As System.Object, n As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiReportAll.ItemClick
-        Dim mSave As New SaveFileDialog
+    Private Sub bbiReportAll_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiReportAll.ItemClick
         Dim rpt As XtraReport
         Dim dt As New DataTable
         dt.Columns.Add("Table", Type.GetType("System.String"))
@@ -150,7 +149,7 @@ Partial Public Class frmMain
 
 
     End Sub
-    Private Sub PreviewNodeReportClick(e As System.Object, n As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiReportSelected.ItemClick
+    Private Sub PreviewNodeReportClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiReportSelected.ItemClick
         Dim rpt As XtraReport
         rpt = New XtraReport
         rpt.LoadLayout(Application.StartupPath + gPath.ReportPath + "Selected.repx")
@@ -186,7 +185,7 @@ Partial Public Class frmMain
         prt.AutoShowParametersPanel = False
         prt.ShowPreview()
     End Sub
-    Private Sub ExportSchemaToPdfClick(e As System.Object, n As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem2.ItemClick
+    Private Sub ExportSchemaToPdfClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem2.ItemClick
         Dim mSave As New SaveFileDialog
         Dim rpt As XtraReport
         Dim dt As New DataTable

@@ -241,8 +241,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub OnEditProjectClick(sender As Object, e As ItemClickEventArgs) Handles bbiInfo.ItemClick
-        Dim AddColumn As New frmEditProject
-        AddColumn.ShowDialog()
+        Dim EditProject As New frmEditProject
+        EditProject.ShowDialog()
         ' Project files are rescanned only when the dialog left a solution path set.
         If SchemeTreeHelper.Project.SolutionPath <> "" Then
             SchemeTreeHelper.ScanProjectFiles()

@@ -5,7 +5,7 @@ Partial Public Class frmMain
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     'Required by the Windows Form Designer
-    Private _components As System.ComponentModel.IContainer
+    Private components As System.ComponentModel.IContainer
 
     Friend WithEvents bbiReloadObjects As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents bbiScheme As DevExpress.XtraBars.BarButtonItem
@@ -50,7 +50,7 @@ Partial Public Class frmMain
     '---------------------------------------------------------------------------------------------------------
     Public Sub New()
         ' This call is required by the designer.
-        BuildMainForm()
+        InitializeComponent()
     End Sub
 
 #End Region
@@ -61,8 +61,8 @@ Partial Public Class frmMain
         ' Only the disposing path releases the component container. When the finalizer calls this
         ' with disposing False, other managed objects may already have been finalized and must not
         ' be touched. The Nothing check covers a form whose container was never created.
-        If disposing AndAlso _components IsNot Nothing Then
-            _components.Dispose()
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
         End If
         ' The base call runs on both paths, so the RibbonForm still does its own cleanup when
         ' called from the finalizer. Skipping it would leave that cleanup undone.

@@ -5,7 +5,7 @@ Public Class frmSelectObject
         dgv02.DataSource = Project.SchemeTreeHelper.MatchedEntries
     End Sub
     Public Property ObjectItem As String
-    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles btnOK.Click
+    Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
         ' Needs both a focused row in the right-hand grid and a chosen mode; otherwise the dialog
         ' stays open.
         If dgv03.GetDataRow(dgv03.FocusedRowHandle) Is Nothing = False And ListBoxControl1.SelectedItem Is Nothing = False Then
@@ -19,7 +19,7 @@ Public Class frmSelectObject
         End If
     End Sub
 
-    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
         ' Cancel returns an empty string.
         ObjectItem = String.Empty
         Me.DialogResult = DialogResult.Cancel

@@ -183,7 +183,7 @@ Partial Public Class frmVBNet
     ''' gives tableObject "b". The selected list item must match a project table name, otherwise
     ''' tableID stays -1 when the table is indexed.
     ''' </summary>
-    Private Function Create_Code_Edit(ByVal l As Long, ByVal objectColumn As String)
+    Private Function Create_Code_Edit(ByVal columnIndex As Long, ByVal objectColumn As String)
         Dim returnItem As New StringBuilder
 
         Dim partObject() As String = objectColumn.Split(".")
@@ -200,20 +200,20 @@ Partial Public Class frmVBNet
 
         ' Branch order decides the template. The integer branches take types that start with
         ' "Integer", so UInteger columns reach the Single/Double group.
-        If controlTable.Columns(l).DataType.StartsWith("Integer") And controlTable.Columns(l).RelatedColumn.Trim = "" And controlTable.Columns(l).AllowNullValues = True Then
-            returnItem.AppendLine(String.Format(ProjectTemplates.CheckForIntegerValues, objectColumn, tableObject, controlTable.Columns(l).Description))
-        ElseIf controlTable.Columns(l).DataType.StartsWith("Integer") And controlTable.Columns(l).RelatedColumn.Trim = "" And controlTable.Columns(l).AllowNullValues = False Then
-            returnItem.AppendLine(String.Format(ProjectTemplates.CheckForNotNullIntegerValues, objectColumn, tableObject, controlTable.Columns(l).Description))
-        ElseIf controlTable.Columns(l).DataType.StartsWith("Integer") And controlTable.Columns(l).RelatedColumn.Trim <> "" Then
-            returnItem.AppendLine(String.Format(ProjectTemplates.RelatedColumn, objectColumn, tableObject, controlTable.Columns(l).Description))
-        ElseIf (controlTable.Columns(l).DataType.Contains("Single") Or controlTable.Columns(l).DataType.Contains("Double") Or controlTable.Columns(l).DataType.Contains("Decimal") Or controlTable.Columns(l).DataType.Contains("UInteger") Or controlTable.Columns(l).DataType.Contains("Long") Or controlTable.Columns(l).DataType.Contains("ULong")) And controlTable.Columns(l).AllowNullValues = True Then
-            returnItem.AppendLine(String.Format(ProjectTemplates.CheckForDoubleValues, objectColumn, tableObject, controlTable.Columns(l).Description))
-        ElseIf (controlTable.Columns(l).DataType.Contains("Single") Or controlTable.Columns(l).DataType.Contains("Double") Or controlTable.Columns(l).DataType.Contains("Decimal") Or controlTable.Columns(l).DataType.Contains("UInteger") Or controlTable.Columns(l).DataType.Contains("Long") Or controlTable.Columns(l).DataType.Contains("ULong")) And controlTable.Columns(l).AllowNullValues = False Then
-            returnItem.AppendLine(String.Format(ProjectTemplates.CheckForNotNullDoubleValues, objectColumn, tableObject, controlTable.Columns(l).Description))
-        ElseIf controlTable.Columns(l).DataType.Contains("String") And controlTable.Columns(l).AllowNullValues = True Then
-            returnItem.AppendLine(String.Format(ProjectTemplates.CheckForLength, objectColumn, tableObject, controlTable.Columns(l).Description, controlTable.Columns(l).DataLength))
-        ElseIf controlTable.Columns(l).DataType.Contains("String") And controlTable.Columns(l).AllowNullValues = False Then
-            returnItem.AppendLine(String.Format(ProjectTemplates.CheckForLengthNotEmpty, objectColumn, tableObject, controlTable.Columns(l).Description, controlTable.Columns(l).DataLength))
+        If controlTable.Columns(columnIndex).DataType.StartsWith("Integer") And controlTable.Columns(columnIndex).RelatedColumn.Trim = "" And controlTable.Columns(columnIndex).AllowNullValues = True Then
+            returnItem.AppendLine(String.Format(ProjectTemplates.CheckForIntegerValues, objectColumn, tableObject, controlTable.Columns(columnIndex).Description))
+        ElseIf controlTable.Columns(columnIndex).DataType.StartsWith("Integer") And controlTable.Columns(columnIndex).RelatedColumn.Trim = "" And controlTable.Columns(columnIndex).AllowNullValues = False Then
+            returnItem.AppendLine(String.Format(ProjectTemplates.CheckForNotNullIntegerValues, objectColumn, tableObject, controlTable.Columns(columnIndex).Description))
+        ElseIf controlTable.Columns(columnIndex).DataType.StartsWith("Integer") And controlTable.Columns(columnIndex).RelatedColumn.Trim <> "" Then
+            returnItem.AppendLine(String.Format(ProjectTemplates.RelatedColumn, objectColumn, tableObject, controlTable.Columns(columnIndex).Description))
+        ElseIf (controlTable.Columns(columnIndex).DataType.Contains("Single") Or controlTable.Columns(columnIndex).DataType.Contains("Double") Or controlTable.Columns(columnIndex).DataType.Contains("Decimal") Or controlTable.Columns(columnIndex).DataType.Contains("UInteger") Or controlTable.Columns(columnIndex).DataType.Contains("Long") Or controlTable.Columns(columnIndex).DataType.Contains("ULong")) And controlTable.Columns(columnIndex).AllowNullValues = True Then
+            returnItem.AppendLine(String.Format(ProjectTemplates.CheckForDoubleValues, objectColumn, tableObject, controlTable.Columns(columnIndex).Description))
+        ElseIf (controlTable.Columns(columnIndex).DataType.Contains("Single") Or controlTable.Columns(columnIndex).DataType.Contains("Double") Or controlTable.Columns(columnIndex).DataType.Contains("Decimal") Or controlTable.Columns(columnIndex).DataType.Contains("UInteger") Or controlTable.Columns(columnIndex).DataType.Contains("Long") Or controlTable.Columns(columnIndex).DataType.Contains("ULong")) And controlTable.Columns(columnIndex).AllowNullValues = False Then
+            returnItem.AppendLine(String.Format(ProjectTemplates.CheckForNotNullDoubleValues, objectColumn, tableObject, controlTable.Columns(columnIndex).Description))
+        ElseIf controlTable.Columns(columnIndex).DataType.Contains("String") And controlTable.Columns(columnIndex).AllowNullValues = True Then
+            returnItem.AppendLine(String.Format(ProjectTemplates.CheckForLength, objectColumn, tableObject, controlTable.Columns(columnIndex).Description, controlTable.Columns(columnIndex).DataLength))
+        ElseIf controlTable.Columns(columnIndex).DataType.Contains("String") And controlTable.Columns(columnIndex).AllowNullValues = False Then
+            returnItem.AppendLine(String.Format(ProjectTemplates.CheckForLengthNotEmpty, objectColumn, tableObject, controlTable.Columns(columnIndex).Description, controlTable.Columns(columnIndex).DataLength))
         End If
 
         ' A data type that matches no branch still returns the "End Get" line followed by an empty

@@ -10,14 +10,14 @@ Partial Class frmVBNet
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        If disposing AndAlso _components IsNot Nothing Then
-            _components.Dispose()
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub
 
     'Required by the Windows Form Designer
-    Private _components As System.ComponentModel.IContainer
+    Private components As System.ComponentModel.IContainer
 
     Friend WithEvents LayoutControl1 As DevExpress.XtraLayout.LayoutControl
     Friend WithEvents Root As DevExpress.XtraLayout.LayoutControlGroup

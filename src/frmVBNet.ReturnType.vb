@@ -1,11 +1,6 @@
 Imports DevExpress.XtraEditors, DevExpress.XtraBars
 Imports System.IO, System.Xml, System.Xml.XPath
-Imports GARTALIN.DevEx.Editors
-Imports MZEasyDataBaseSchema.MZExcelUtilities
-Imports MZEasyDataBaseSchema.MZConnectionFunctions
-Imports MZEasyDataBaseSchema.MZFormUtilities
 Imports DevExpress.XtraTreeList.Nodes
-Imports MZEasyDataBaseSchema.MZGeneralUtilities
 
 Partial Public Class frmVBNet
     Inherits XtraForm

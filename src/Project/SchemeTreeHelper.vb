@@ -21,51 +21,42 @@ Namespace Global.Project
    Return Security.DecryptTextU(text, Resources.StringTable.GetString(1382))
   End Function
 
-  Public Sub AddSchemeNode(ByVal nodeName As String, ByVal tag As String, Optional ByVal remark As String = "")
-   Dim caption0 As String = frmMain.tlScheme.Columns(0).Caption
-    Dim caption1 As String = frmMain.tlScheme.Columns(1).Caption
-    Dim caption2 As String = frmMain.tlScheme.Columns(2).Caption
-    Dim caption3 As String = frmMain.tlScheme.Columns(3).Caption
-    Dim caption4 As String = frmMain.tlScheme.Columns(4).Caption
-    Dim caption5 As String = frmMain.tlScheme.Columns(5).Caption
-    Dim caption6 As String = frmMain.tlScheme.Columns(6).Caption
-    Dim caption7 As String = frmMain.tlScheme.Columns(7).Caption
-    Dim caption8 As String = frmMain.tlScheme.Columns(8).Caption
-    frmMain.tlScheme.Nodes.Add(New Object() {nodeName, False, remark, "", "", "", False, tag, ""})
+  Public Sub AddSchemeNode(ByVal tableName As String, ByVal description As String, Optional ByVal identityColumn As String = "")
+    frmMain.tlScheme.Nodes.Add(New Object() {tableName, False, identityColumn, "", "", "", False, description, ""})
     frmMain.tlScheme.Nodes.LastNode.SelectImageIndex = 0
   End Sub
 
-  Public Sub AddSchemeNodeAt(ByVal nodeName As String, ByVal tag As String, ByVal position As Long, Optional ByVal remark As String = "")
-   frmMain.tlScheme.Nodes.Add(New Object() {nodeName, False, remark, "", "", "", False, tag, ""})
+  Public Sub AddSchemeNodeAt(ByVal tableName As String, ByVal description As String, ByVal position As Long, Optional ByVal identityColumn As String = "")
+   frmMain.tlScheme.Nodes.Add(New Object() {tableName, False, identityColumn, "", "", "", False, description, ""})
    frmMain.tlScheme.Nodes.LastNode.SelectImageIndex = 0
    frmMain.tlScheme.SetNodeIndex(frmMain.tlScheme.Nodes.LastNode, CInt(position))
    frmMain.tlScheme.FocusedNode = frmMain.tlScheme.Nodes(CInt(position))
   End Sub
 
-  Public Sub AddChildNode(ByVal primaryKey As Boolean, ByVal fieldName As String, ByVal fieldType As String, ByVal fieldSize As String, ByVal defaultValue As String, ByVal nullable As Boolean, ByVal tag As String, ByVal remark As String)
+  Public Sub AddChildNode(ByVal primaryKey As Boolean, ByVal autoIncrease As String, ByVal columnName As String, ByVal dataType As String, ByVal dataLength As String, ByVal allowNull As Boolean, ByVal description As String, ByVal relatedColumn As String)
     ' When a field is focused, the new field goes to its parent table instead of becoming a child
     ' of the field.
     If frmMain.tlScheme.FocusedNode.Level = 0 Then
      ' The first column holds the field's ordinal, which is the child count before the add, so
      ' ordinals start at 0.
-     frmMain.tlScheme.FocusedNode.Nodes.Add(New Object() {frmMain.tlScheme.FocusedNode.Nodes.Count, primaryKey, fieldName, fieldType, fieldSize, defaultValue, nullable, tag, remark})
+     frmMain.tlScheme.FocusedNode.Nodes.Add(New Object() {frmMain.tlScheme.FocusedNode.Nodes.Count, primaryKey, autoIncrease, columnName, dataType, dataLength, allowNull, description, relatedColumn})
      frmMain.tlScheme.FocusedNode.Nodes.LastNode.ImageIndex = 1
      frmMain.tlScheme.FocusedNode.Nodes.LastNode.SelectImageIndex = 1
     Else
-     frmMain.tlScheme.FocusedNode.ParentNode.Nodes.Add(New Object() {frmMain.tlScheme.FocusedNode.ParentNode.Nodes.Count, primaryKey, fieldName, fieldType, fieldSize, defaultValue, nullable, tag, remark})
+     frmMain.tlScheme.FocusedNode.ParentNode.Nodes.Add(New Object() {frmMain.tlScheme.FocusedNode.ParentNode.Nodes.Count, primaryKey, autoIncrease, columnName, dataType, dataLength, allowNull, description, relatedColumn})
      frmMain.tlScheme.FocusedNode.ParentNode.Nodes.LastNode.ImageIndex = 1
      frmMain.tlScheme.FocusedNode.ParentNode.Nodes.LastNode.SelectImageIndex = 1
     End If
   End Sub
 
-  Public Sub AddChildNodeAt(ByVal primaryKey As Boolean, ByVal fieldName As String, ByVal fieldType As String, ByVal fieldSize As String, ByVal defaultValue As String, ByVal nullable As Boolean, ByVal tag As String, ByVal remark As String, ByVal position As Long)
+  Public Sub AddChildNodeAt(ByVal primaryKey As Boolean, ByVal autoIncrease As String, ByVal columnName As String, ByVal dataType As String, ByVal dataLength As String, ByVal allowNull As Boolean, ByVal description As String, ByVal relatedColumn As String, ByVal position As Long)
    If frmMain.tlScheme.FocusedNode.Level = 0 Then
-    frmMain.tlScheme.FocusedNode.Nodes.Add(New Object() {frmMain.tlScheme.FocusedNode.Nodes.Count, primaryKey, fieldName, fieldType, fieldSize, defaultValue, nullable, tag, remark})
+    frmMain.tlScheme.FocusedNode.Nodes.Add(New Object() {frmMain.tlScheme.FocusedNode.Nodes.Count, primaryKey, autoIncrease, columnName, dataType, dataLength, allowNull, description, relatedColumn})
     frmMain.tlScheme.FocusedNode.Nodes.LastNode.ImageIndex = 1
     frmMain.tlScheme.FocusedNode.Nodes.LastNode.SelectImageIndex = 1
     frmMain.tlScheme.SetNodeIndex(frmMain.tlScheme.FocusedNode.Nodes.LastNode, CInt(position))
    Else
-    frmMain.tlScheme.FocusedNode.ParentNode.Nodes.Add(New Object() {frmMain.tlScheme.FocusedNode.ParentNode.Nodes.Count, primaryKey, fieldName, fieldType, fieldSize, defaultValue, nullable, tag, remark})
+    frmMain.tlScheme.FocusedNode.ParentNode.Nodes.Add(New Object() {frmMain.tlScheme.FocusedNode.ParentNode.Nodes.Count, primaryKey, autoIncrease, columnName, dataType, dataLength, allowNull, description, relatedColumn})
     frmMain.tlScheme.FocusedNode.ParentNode.Nodes.LastNode.ImageIndex = 1
     frmMain.tlScheme.FocusedNode.ParentNode.Nodes.LastNode.SelectImageIndex = 1
     frmMain.tlScheme.SetNodeIndex(frmMain.tlScheme.FocusedNode.ParentNode.Nodes.LastNode, CInt(position))
