@@ -289,13 +289,13 @@ Partial Public Class frmMain
                         _currentColumn = New _Column
                         ' Copied columns never carry the primary key flag.
                         _currentColumn.PrimeryKey = False
-                        _currentColumn.AutoIncrease = CType(node.GetValue(2), String)
-                        _currentColumn.Name = CType(node.GetValue(3), String)
-                        _currentColumn.DataType = CType(node.GetValue(4), String)
-                        _currentColumn.DataLength = CType(node.GetValue(5), String)
-                        _currentColumn.AllowNullValues = CType(node.GetValue(6), Boolean)
-                        _currentColumn.Description = CType(node.GetValue(7), String)
-                        _currentColumn.RelatedColumn = CType(node.GetValue(8), String)
+                        _currentColumn.AutoIncrease = node.GetValue(2)
+                        _currentColumn.Name = node.GetValue(3)
+                        _currentColumn.DataType = node.GetValue(4)
+                        _currentColumn.DataLength = node.GetValue(5)
+                        _currentColumn.AllowNullValues = node.GetValue(6)
+                        _currentColumn.Description = node.GetValue(7)
+                        _currentColumn.RelatedColumn = node.GetValue(8)
                         _columns.Add(_currentColumn)
                     End If
                 Next
@@ -392,15 +392,15 @@ Partial Public Class frmMain
 
             For i As Integer = 0 To tlScheme.Nodes.Count - 1
                 Dim Table As New _Table
-                Table.Name = CType(tlScheme.Nodes(i).GetValue(0), String)
-                Table.Description = CType(tlScheme.Nodes(i).GetValue(7), String)
-                Table.IdentityColumn = CType(tlScheme.Nodes(i).GetValue(2), String)
+                Table.Name = tlScheme.Nodes(i).GetValue(0)
+                Table.Description = tlScheme.Nodes(i).GetValue(7)
+                Table.IdentityColumn = tlScheme.Nodes(i).GetValue(2)
                 For x = 0 To tlScheme.Nodes(i).Nodes.Count - 1
                     Dim MyColumn As TreeListNode = tlScheme.Nodes(i).Nodes.Item(x)
                     ' Column value order is 0 position, 1 a flag, 2 auto-increase, 3 name, 4 type,
                     ' 5 length, 6 nullable, 7 description, 8 related column. It must match the
                     ' AddColumn parameter order.
-                    Table.AddColumn(CType(MyColumn.GetValue(0), Long), CType(MyColumn.GetValue(1), Boolean), CType(MyColumn.GetValue(2), String), CType(MyColumn.GetValue(3), String), CType(MyColumn.GetValue(4), String), CType(MyColumn.GetValue(5), String), CType(MyColumn.GetValue(6), Boolean), CType(MyColumn.GetValue(7), String), CType(MyColumn.GetValue(8), String))
+                    Table.AddColumn(MyColumn.GetValue(0), MyColumn.GetValue(1), MyColumn.GetValue(2), MyColumn.GetValue(3), MyColumn.GetValue(4), MyColumn.GetValue(5), MyColumn.GetValue(6), MyColumn.GetValue(7), MyColumn.GetValue(8))
                 Next
                 MyTables.Add(Table)
             Next

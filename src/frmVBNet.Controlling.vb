@@ -20,8 +20,8 @@ Partial Public Class frmVBNet
         ' Cells 7 and 8 are read once here because the branches up to the 10088 case splice them
         ' in. The branches that test cell 3 use cell 2 instead and ignore these two locals. If a
         ' cell holds Nothing, the & concatenations below add no text for it.
-        Dim columnType As String = CStr(tlColumns.Nodes(id).GetValue(7))
-        Dim columnValue As String = CStr(tlColumns.Nodes(id).GetValue(8))
+        Dim columnType As String = tlColumns.Nodes(id).GetValue(7)
+        Dim columnValue As String = tlColumns.Nodes(id).GetValue(8)
         ' Select Case runs the first Case whose string equals cell 1, so Case order matters only
         ' if two table entries are equal. A value that matches no Case reaches End Function and
         ' returns Nothing, the same result as the explicit Return Nothing branches.

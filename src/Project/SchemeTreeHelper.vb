@@ -81,7 +81,7 @@ Namespace Global.Project
      Application.DoEvents()
      ' Progress runs from 0 on the first file to 100 on the last, e.g. with 5 files index 4 gives
      ' 4 / 4 * 100 = 100.
-     frmMain.beiProgressAction.EditValue = CDbl(index) / CDbl(Math.Max(files.Count - 1, 1)) * 100R
+     frmMain.beiProgressAction.EditValue = index / Math.Max(files.Count - 1, 1) * 100
      Dim content As String = FileSystem.ReadAllText(files(index))
      If content.Contains(Resources.StringTable.GetString(29146)) Or content.Contains(Resources.StringTable.GetString(29230)) Or content.Contains(Resources.StringTable.GetString(29326)) Then
       Dim fileName As String = FileSystem.GetFileInfo(files(index)).Name
